@@ -940,7 +940,8 @@ NoLetters:
 
     Private Sub BuildLocator()
 
-        ' Walks every "[CDC" marker in chapters 1 to 11 and parses each one into Locaterec.
+        ' Walks every "[CDC" marker in chapters 1 to 11, parses each one into Locaterec and adds it
+        ' to the locator file.
         Dim CurrentLocRec As Short
         Dim ChapterIndex As Integer
         Dim CurrentEndPos As Long
@@ -989,6 +990,7 @@ NoLetters:
                     ImageNum = Val(Format$(Mid(CurrentString, 10, 3), "General Number"))
                     rtfMainBook.SelectionStart = rtfMainBook.SelectionStart + 14
                     Locaterec.LocText = QuoteStr
+                    CurrentLocator.AddRec(Locaterec)
                 ElseIf Mid(CurrentString, 5, 1) = "T" Or Mid(CurrentString, 5, 1) = "S" Then
                     ' "T" and "S" markers run to "]". Character 5 is the type, 6 to 9 the link,
                     ' and the text starts at 11. "[CDCT0302 Luster]" gives type T, link 0302 and
@@ -1001,6 +1003,7 @@ NoLetters:
                     Locaterec.LocLinkStr = Mid(CurrentString, 6, 4)
                     Locaterec.LocChar = rtfMainBook.SelectionStart + rtfMainBook.SelectionLength
                     Locaterec.LocText = Mid(CurrentString, 11, rtfMainBook.SelectionLength - 11)
+                    CurrentLocator.AddRec(Locaterec)
                 End If
                 'Code for both special and topic locators
                 CurrentEndPos = rtfMainBook.SelectionStart + rtfMainBook.SelectionLength

@@ -27,20 +27,9 @@ Module PublicData
     End Structure
 
 
-    Public Structure WordRecord
-        <VBFixedString(32), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=32)> Public WordStr As String
-        ''' <summary>
-        ''' Element 0 holds how many entries the user created, so real entries run from index 1 to
-        ''' that count.
-        ''' </summary>
-        Public WordCount() As Short  'element[0] = number of elements created by user (count starts at one)
-    End Structure
     Public Const gblWordRecLength As Short = 256
     Public Const gblSmallTopicHeight As Short = 64
     Public Const gblTallTopicHeight As Short = 200
-    Public Structure WordMasterRecord
-        Public LetterMast() As Object
-    End Structure
     ''' <summary>
     ''' Callers pick a message by its position, so keep the order and add new messages only at the
     ''' end.
@@ -74,24 +63,6 @@ Module PublicData
         <VBFixedString(254), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=254)> Public PostitExtra As String
     End Structure
 
-    ''' <summary>
-    ''' The layout is 2+128+2+4+2+16+5*2+254 = 418 bytes; LocChar is a 4-byte Integer.
-    ''' </summary>
-    Public Structure LocatorRecord
-        <VBFixedString(2), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=2)> Public LocType As String
-        <VBFixedString(128), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=128)> Public LocText As String
-        Dim LocChap As Short
-        Dim LocChar As Integer
-        Dim LocObj As Short
-        <VBFixedString(16), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=16)> Public LocLinkStr As String
-        Dim LocColor As Short
-        Dim LocFont As Short
-        Dim LocFSize As Short
-        Dim LocFBold As Short
-        Dim LocIndex As Short
-        <VBFixedString(254), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=254)> Public LocExtra As String
-
-    End Structure
 
     ' Document data structures
     Public Structure BookTextRecord
