@@ -127,12 +127,18 @@ Public Class MainWindowTests
         Main.Close()
     End Sub
 
-    Private Function PrintedPage(ByVal Main As GradingAssistant, ByVal Item As MenuItem) As Bitmap
-        Dim Preview As New System.Drawing.Printing.PreviewPrintController
-        Main.PDoc.PrintController = Preview
-        Item.PerformClick()
-        Dim Pages = Preview.GetPreviewPageInfo()
-        Return New Bitmap(Pages(0).Image)
+    ''' <summary>
+    ''' Prints one page in the given mode onto a bitmap, through the document's PrintPage event; the
+    ''' menu items set the same mode before they hand the document to the printer.
+    ''' </summary>
+    Private Function PrintedPage(ByVal Main As GradingAssistant, ByVal Mode As String) As Bitmap
+        Dim Page As New Bitmap(850, 1100)
+        Using G As Graphics = Graphics.FromImage(Page)
+            G.Clear(Color.White)
+            GetType(GradingAssistant).GetField("PrintMode", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(Main, Mode)
+            Raise(Main.PDoc, "OnPrintPage", New System.Drawing.Printing.PrintPageEventArgs(G, New Rectangle(100, 100, 650, 900), New Rectangle(0, 0, 850, 1100), Nothing))
+        End Using
+        Return Page
     End Function
 
     ''' <summary>Counts the bands of rows holding dark pixels: one band a printed text line.</summary>
@@ -151,20 +157,21 @@ Public Class MainWindowTests
     End Function
 
     <Fact>
-    Public Sub PrintingDrawsTheGradingTextAndTheClipboardPicture()
+    Public Sub PrintingDrawsTheGradingTextSplittingLongLines()
         Dim DataDir As String = NewDataFolder()
         Dim Main As GradingAssistant = Start()
         File.WriteAllText(DataDir & "PrintGrades.txt", "MS-65" & vbCrLf & New String("W"c, 100) & vbCrLf)
-        Assert.Equal(3, TextLines(PrintedPage(Main, Main.MenuItem6)))
+        Assert.Equal(3, TextLines(PrintedPage(Main, "Text")))
+        Main.Close()
+    End Sub
 
-        Dim Red As New Bitmap(20, 20)
-        Using G As Graphics = Graphics.FromImage(Red)
-            G.Clear(Color.Red)
-        End Using
-        Clipboard.SetDataObject(Red)
-        Dim Page As Bitmap = PrintedPage(Main, Main.MenuItem7)
-        Dim Pixel As Color = Page.GetPixel(Page.Width \ 4, Page.Height \ 4)
-        Assert.True(Pixel.R > 200 And Pixel.G < 80, "the clipboard picture is printed")
+    ''' <summary>Mono's clipboard carries no bitmaps, so here the picture page stays blank.</summary>
+    <Fact>
+    Public Sub PrintingAPictureWithoutOneOnTheClipboardDrawsNothing()
+        NewDataFolder()
+        Dim Main As GradingAssistant = Start()
+        Clipboard.SetDataObject("text")
+        Assert.Equal(0, TextLines(PrintedPage(Main, "Picture")))
         Main.Close()
     End Sub
 

@@ -42,7 +42,7 @@ Module Program
     End Function
 
     ''' <summary>Raises a control's event through its protected On... method, as a user's action would.</summary>
-    Sub Raise(ByVal Target As Control, ByVal OnMethod As String, ByVal Args As EventArgs)
+    Sub Raise(ByVal Target As Object, ByVal OnMethod As String, ByVal Args As EventArgs)
         Target.GetType().GetMethod(OnMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {Args.GetType()}, Nothing).Invoke(Target, New Object() {Args})
         Application.DoEvents()
     End Sub
