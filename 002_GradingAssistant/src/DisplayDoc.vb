@@ -52,6 +52,7 @@ Namespace Global.DisplayDoc
                 For i As Integer = 1 To NumSearchWords
                     Pos = rtfChapter.Find(SearchWords(i), 0, RichTextBoxFinds.None)
                     Do While Pos >= 0
+                        rtfChapter.Select(Pos, Len(SearchWords(i)))
                         rtfChapter.SelectionColor = Color.Red
                         Pos = Pos + Len(SearchWords(i))
                         If Pos >= rtfChapter.TextLength Then Exit Do

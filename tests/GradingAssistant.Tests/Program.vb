@@ -51,11 +51,12 @@ Module Program
         Raise(Target, "OnClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Clicks a rich text box at a character, as the locator windows read their markers.</summary>
-    Sub ClickAt(ByVal Box As RichTextBox, ByVal Position As Integer)
-        Box.SelectionStart = Position
-        Box.SelectionLength = 0
-        Raise(Box, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+    ''' <summary>Clicks a rich text box on the first place showing Shown, as a user would.</summary>
+    Sub ClickOn(ByVal Box As RichTextBox, ByVal Shown As String)
+        Box.SelectionStart = Box.Find(Shown)
+        Box.ScrollToCaret()
+        Dim At As Point = Box.GetPositionFromCharIndex(Box.SelectionStart + 1)
+        Raise(Box, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, At.X + 1, At.Y + 2, 0))
     End Sub
 
 End Module
