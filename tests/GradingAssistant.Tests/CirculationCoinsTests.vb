@@ -65,12 +65,17 @@ Public Class CirculationCoinsTests
     End Sub
 
     <Fact>
-    Public Sub MemorialSideOnlyForTheTypeThatHasIt()
+    Public Sub SideAndAnaOptionsReloadTheType()
         ChooseType("s__te")
         Click(Grader.UPBG5)
         Grader.UOptSide.Value = 2
         Assert.Equal("2", CStr(Grader.UOptSide.Value))
         Assert.Equal("F-12,,", Strip(Grader.UTabGalLeft))
+        Assert.Equal("", Grader.UOSUncSelect.Items(0).DisplayText)
+        Grader.UOptSide.Value = 0
+        Assert.Equal("MS-63", Grader.UOSUncSelect.Items(0).DisplayText)
+        Grader.UCEANA.Checked = True
+        Assert.Equal("", Grader.UOSUncSelect.Items(0).DisplayText)
         ChooseType("nla38")
         Assert.Equal("-", Grader.UOptSide.Items(2).DisplayText)
         Grader.UOptSide.Value = 2

@@ -15,6 +15,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub StartShowsGroupsAboutTextAndWritesDefaultLayout()
         Dim DataDir As String = NewDataFolder()
+        Assert.Equal(GetType(GradingAssistant), GetType(GradingAssistant).Assembly.EntryPoint.DeclaringType)
         Dim Main As GradingAssistant = Start()
         Assert.Equal("Grading Standards", Main.UBar.Groups(0).Text)
         Assert.Equal("General Grading Information", Main.UBar.Groups(1).Text)
