@@ -2,7 +2,8 @@ Namespace Global.DisplayDoc
 
     ''' <summary>
     ''' A chapter window: shows bint\Chapter n.bin (RTF) under a title strip SmallTopicHeight high,
-    ''' starting at character ScrollPosition; with ColorWords every search word is marked red.
+    ''' starting at character ScrollPosition; with ColorWords the search words are marked red as
+    ''' DisplayLocator.Color_Words marks them, and it starts at the earliest hit.
     ''' </summary>
     Public Class DisplayDoc
         Inherits DisplayWin.DisplayWin
@@ -17,6 +18,7 @@ Namespace Global.DisplayDoc
         Friend TopicStrip As New Label
 
         Public Sub New()
+            ClientSize = New Size(572, 546)
             rtfChapter.Dock = DockStyle.Fill
             rtfChapter.ReadOnly = True
             TopicStrip.Dock = DockStyle.Top
@@ -39,6 +41,7 @@ Namespace Global.DisplayDoc
 
         Private Sub LoadChapter()
             Dim Pos As Integer
+            Dim Found As Integer
             TopicStrip.Height = SmallTopicHeight
             TopicStrip.Text = Text
             Try
@@ -49,15 +52,20 @@ Namespace Global.DisplayDoc
                 Exit Sub
             End Try
             If ColorWords Then
+                ' As Color_Words: at most 200 hits a word; a hit at 0 or at the end of the last one
+                ' ends the word; the earliest hit (the end with none) becomes the start.
+                ScrollPosition = rtfChapter.TextLength
                 For i As Integer = 1 To NumSearchWords
-                    Pos = rtfChapter.Find(SearchWords(i), 0, RichTextBoxFinds.None)
-                    Do While Pos >= 0
-                        rtfChapter.Select(Pos, Len(SearchWords(i)))
+                    Pos = 0
+                    For Hit As Integer = 1 To 200
+                        If Pos >= rtfChapter.TextLength - 5 Then Exit For
+                        Found = rtfChapter.Find(Trim(SearchWords(i)), Pos, RichTextBoxFinds.None)
+                        If Found <= Pos Then Exit For
+                        rtfChapter.Select(Found, Len(SearchWords(i)))
                         rtfChapter.SelectionColor = Color.Red
-                        Pos = Pos + Len(SearchWords(i))
-                        If Pos >= rtfChapter.TextLength Then Exit Do
-                        Pos = rtfChapter.Find(SearchWords(i), Pos, RichTextBoxFinds.None)
-                    Loop
+                        ScrollPosition = Math.Min(ScrollPosition, Found)
+                        Pos = Found + Len(SearchWords(i))
+                    Next Hit
                 Next i
             End If
             rtfChapter.SelectionStart = Math.Min(ScrollPosition, rtfChapter.TextLength)

@@ -127,9 +127,6 @@ Namespace Infragistics.Win.Misc
 
         Private _filtering As Boolean
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub

@@ -21,9 +21,6 @@ Namespace Infragistics.Win.UltraWinToolTip
 
         Private ReadOnly _tip As New ToolTip()
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub

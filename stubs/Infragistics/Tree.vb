@@ -15,14 +15,6 @@ Namespace Infragistics.Win.UltraWinTree
 
         Private _nodes As UltraTreeNodesCollection
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(key As String, text As String)
-            MyBase.New(text)
-            Name = key
-        End Sub
-
         Public Property Key As String
             Get
                 Return Name
@@ -74,8 +66,6 @@ Namespace Infragistics.Win.UltraWinTree
 
     ' Typed view of a TreeNodeCollection holding UltraTreeNodes.
     Public Class UltraTreeNodesCollection
-        Implements IEnumerable
-
         Private ReadOnly _nodes As TreeNodeCollection
 
         Friend Sub New(nodes As TreeNodeCollection)
@@ -94,19 +84,9 @@ Namespace Infragistics.Win.UltraWinTree
             End Get
         End Property
 
-        Public Function Add(key As String, text As String) As UltraTreeNode
-            Dim node As New UltraTreeNode(key, text)
-            _nodes.Add(node)
-            Return node
-        End Function
-
         Public Sub AddRange(nodes As UltraTreeNode())
             _nodes.AddRange(nodes)
         End Sub
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _nodes.GetEnumerator()
-        End Function
     End Class
 
     ' A TreeView whose ActiveNode is the selected node. AfterSelect fires once per new

@@ -21,14 +21,6 @@ Namespace Infragistics.Win
         Private _dataValue As Object
         Friend Button As RadioButton ' the radio button showing this item, set by the option set
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(dataValue As Object, displayText As String)
-            _dataValue = dataValue
-            _displayText = displayText
-        End Sub
-
         Public Property Tag As Object
 
         Public Property DataValue As Object
@@ -103,12 +95,6 @@ Namespace Infragistics.Win
         Friend Sub New(changed As Action(Of ValueListItem))
             MyBase.New(changed)
         End Sub
-
-        Public Overloads Function Add(dataValue As Object, displayText As String) As ValueListItem
-            Dim item As New ValueListItem(dataValue, displayText)
-            Add(item)
-            Return item
-        End Function
     End Class
 
     Public Enum GradientStyle

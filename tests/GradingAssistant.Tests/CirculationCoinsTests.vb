@@ -15,9 +15,10 @@ Public Class CirculationCoinsTests
     End Sub
 
     Private Sub ChooseType(ByVal Key As String)
-        For Each Series As Infragistics.Win.UltraWinTree.UltraTreeNode In Grader.UltraTree1.Nodes(0).Nodes
-            For Each Node As Infragistics.Win.UltraWinTree.UltraTreeNode In Series.Nodes
-                If Node.Key = Key Then Grader.UltraTree1.ActiveNode = Node
+        Dim Series As Infragistics.Win.UltraWinTree.UltraTreeNodesCollection = Grader.UltraTree1.Nodes(0).Nodes
+        For i As Integer = 0 To Series.Count - 1
+            For j As Integer = 0 To Series(i).Nodes.Count - 1
+                If Series(i).Nodes(j).Key = Key Then Grader.UltraTree1.ActiveNode = Series(i).Nodes(j)
             Next
         Next
         Application.DoEvents()

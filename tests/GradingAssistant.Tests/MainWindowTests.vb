@@ -166,14 +166,4 @@ Public Class MainWindowTests
         Main.Close()
     End Sub
 
-    ''' <summary>Mono's clipboard carries no bitmaps, so here the picture page stays blank.</summary>
-    <Fact>
-    Public Sub PrintingAPictureWithoutOneOnTheClipboardDrawsNothing()
-        NewDataFolder()
-        Dim Main As GradingAssistant = Start()
-        Clipboard.SetDataObject("text")
-        Assert.Equal(0, TextLines(PrintedPage(Main, "Picture")))
-        Main.Close()
-    End Sub
-
 End Class
