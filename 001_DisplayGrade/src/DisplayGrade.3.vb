@@ -373,10 +373,11 @@ Partial Public Class DisplayGrade
     End Sub
 
     Private Sub UBNotes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UBNotes.Click
-        ' Re-read from the tree so the notes match the type shown now.
-        SelectedCoinPic = UltraTree1.ActiveNode.Key
         rtfNotes.WordWrap = True
         Try
+            ' Re-read from the tree so the notes match the type shown now.
+            ' With no type chosen yet there is no active node, and the fallback text is shown.
+            SelectedCoinPic = UltraTree1.ActiveNode.Key
 
             ' Notes are read from MainDir\bint\<coin key>.rtf. Any load failure shows the fallback
             ' text instead.

@@ -9,12 +9,13 @@ Partial Public Class DisplayGrade
 
     Private Sub UBFocal_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UBFocal.Click
 
-        ' The active tree node's key becomes the coin key that the gallery and LoadImages build
-        ' their file names from.
-        SelectedCoinPic = UltraTree1.ActiveNode.Key
-
         rtfNotes.WordWrap = False
         Try
+            ' The active tree node's key becomes the coin key that the gallery and LoadImages build
+            ' their file names from.
+            ' With no type chosen yet there is no active node, and the fixed message is shown.
+            SelectedCoinPic = UltraTree1.ActiveNode.Key
+
             ' The note file is bint\s + coin key + .rtf. Any failure to load it, such as a missing
             ' file, shows the fixed message instead.
             rtfNotes.LoadFile(MainDir & "bint\s" & SelectedCoinPic & ".rtf")
@@ -89,7 +90,7 @@ Partial Public Class DisplayGrade
                         UPBGalLeft.Image = ""
                     End Try
                 Else
-                    OFD1.ShowDialog()
+                    If OFD1.ShowDialog() <> DialogResult.OK Then Exit Select
                     Try
                         UPBGalLeft.Image = System.Drawing.Image.FromFile(OFD1.FileName)
                     Catch ex As Exception
@@ -124,7 +125,7 @@ Partial Public Class DisplayGrade
                         UPBGalMid.Image = ""
                     End Try
                 Else
-                    OFD1.ShowDialog()
+                    If OFD1.ShowDialog() <> DialogResult.OK Then Exit Select
                     Try
                         UPBGalMid.Image = System.Drawing.Image.FromFile(OFD1.FileName)
                     Catch ex As Exception
@@ -156,7 +157,7 @@ Partial Public Class DisplayGrade
                         UPBGalRight.Image = ""
                     End Try
                 Else
-                    OFD1.ShowDialog()
+                    If OFD1.ShowDialog() <> DialogResult.OK Then Exit Select
                     Try
                         UPBGalRight.Image = System.Drawing.Image.FromFile(OFD1.FileName)
                     Catch ex As Exception

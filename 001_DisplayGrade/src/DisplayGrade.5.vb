@@ -43,9 +43,9 @@ Partial Public Class DisplayGrade
                         UPBGalLeft.Image = ""
                     End Try
                 Else
-                    ' The dialog result is not checked, and loading goes ahead with whatever
-                    ' FileName holds. A failure to open it is caught below.
-                    OFD1.ShowDialog()
+                    ' A cancelled dialog leaves the pane and its tabs as they are. A failure to
+                    ' open the chosen file is caught below.
+                    If OFD1.ShowDialog() <> DialogResult.OK Then Exit Select
                     Try
                         UPBGalLeft.Image = Image.FromFile(OFD1.FileName)
                     Catch ex As Exception
@@ -80,7 +80,7 @@ Partial Public Class DisplayGrade
                         UPBGalMid.Image = ""
                     End Try
                 Else
-                    OFD1.ShowDialog()
+                    If OFD1.ShowDialog() <> DialogResult.OK Then Exit Select
                     Try
                         UPBGalMid.Image = Image.FromFile(OFD1.FileName)
                     Catch ex As Exception
@@ -112,7 +112,7 @@ Partial Public Class DisplayGrade
                         UPBGalRight.Image = ""
                     End Try
                 Else
-                    OFD1.ShowDialog()
+                    If OFD1.ShowDialog() <> DialogResult.OK Then Exit Select
                     Try
                         UPBGalRight.Image = Image.FromFile(OFD1.FileName)
                     Catch ex As Exception

@@ -487,8 +487,9 @@ Public Class DisplayLocator
             For i = 1 To Len(SearchString)
                 ' A space ends a word. Words of three or fewer characters are dropped together
                 ' with their "+" flag, but the last word is kept at any length.
+                ' Words past the eighth are dropped: the counts hold eight words.
                 If Mid(SearchString, i, 1) = " " Then   'new word in text search
-                    If Len(Currentinput) > 3 Then
+                    If Len(Currentinput) > 3 And NumSearchWords < 8 Then
                         NumSearchWords += 1
                         SearchWords(NumSearchWords) = Currentinput
                         Currentinput = ""
@@ -510,7 +511,7 @@ Public Class DisplayLocator
 
             Next i
 
-            If Len(Currentinput) > 0 Then
+            If Len(Currentinput) > 0 And NumSearchWords < 8 Then
                 NumSearchWords += 1
                 SearchWords(NumSearchWords) = Currentinput
                 Currentinput = ""
@@ -523,7 +524,7 @@ Public Class DisplayLocator
                 ' Only words starting with A to Z are looked up, each first letter in its own
                 ' ".wrd" file under bint. The second character must also be A to Z for EndPos to
                 ' fall in 1 to 26.
-                If Mid(SearchWords(i), 1, 1) >= "A" And Mid(SearchWords(i), 1, 1) <= "Z" Then
+                If Mid(SearchWords(i), 1, 1) >= "A" And Mid(SearchWords(i), 1, 1) <= "Z" And Mid(SearchWords(i), 2, 1) >= "A" And Mid(SearchWords(i), 2, 1) <= "Z" Then
                     Currentinput = Chr(Asc(Mid(SearchWords(i), 2, 1)) + i - 1)
                     DLWords.FileName = Mid(SearchWords(i), 1, 1)
                     DLWords.FileExt = ".wrd"

@@ -98,7 +98,7 @@ Public Class GradingAssistant
             UBAbout.Show()
             rtfUserInstruct.Focus()
         Catch ex As Exception
-
+            errSM.DisplayMsg(1, 0)
         End Try
     End Sub
 
@@ -108,7 +108,7 @@ Public Class GradingAssistant
             UBAbout.Show()
             rtfUserInstruct.Focus()
         Catch ex As Exception
-
+            errSM.DisplayMsg(1, 0)
         End Try
     End Sub
 
@@ -563,7 +563,7 @@ Public Class GradingAssistant
             Else
             End If
         Catch ex As Exception
-
+            errSM.DisplayMsg(1, 0)
 
         End Try
     End Sub
@@ -638,10 +638,17 @@ Public Class GradingAssistant
                         Response = 28
                         ' File number 28 is opened with a 1024 record length, and the file is read
                         ' from the main folder.
-                        FileOpen(Response, Trim(gblMainDir) & "PrintGrades.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default, 1024)
+                        ' It is opened on the first page only and stays open for the pages after it.
+                        If gblNumPages = 0 Then FileOpen(Response, Trim(gblMainDir) & "PrintGrades.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default, 1024)
+                        gblNumPages += 1
 
                         Count = 0
                         Do While Not EOF(Response)
+                            ' A page ends when two more lines would pass its bottom margin.
+                            If YLines + ((Count + 2) * PrtFont.GetHeight(e.Graphics)) > e.MarginBounds.Bottom Then
+                                e.HasMorePages = True
+                                Exit Sub
+                            End If
                             Printlog = LineInput(Response)
                             ' Lines of 72 or more characters are split once, into 71 characters
                             ' and the rest. A 100-character line prints as 71 and 29, and the rest
@@ -670,7 +677,6 @@ Public Class GradingAssistant
                         FileClose(Response)
                         SBar = Printlog
 
-                        ' All text goes on one page because HasMorePages is never set True.
                         e.HasMorePages = False ' Indicate that this is the last page of print.
 
                     Catch ex As Exception
@@ -685,6 +691,8 @@ Public Class GradingAssistant
         Catch ex As Exception
             MsgBox("Unable to print selection!")
             e.HasMorePages = False
+        Finally
+            PrtFont.Dispose()
         End Try
     End Sub
 

@@ -112,6 +112,10 @@ Public Class CirculationCoinsTests
 
     <Fact>
     Public Sub NotesAndFocalAreasShowTheirFileOrTheFallback()
+        Click(Grader.UBNotes)
+        Assert.Equal("No notes available for the currently selected coin type.", Grader.rtfNotes.Text)
+        Click(Grader.UBFocal)
+        Assert.StartsWith("Focal areas are only available", Grader.rtfNotes.Text)
         ChooseType("s__te")
         Click(Grader.UBNotes)
         Assert.True(Grader.UGBNotes.Visible)

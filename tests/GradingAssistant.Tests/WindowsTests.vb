@@ -70,6 +70,9 @@ Public Class WindowsTests
         Assert.Equal(1, NumSearchWords)
         Assert.Contains("Chapter 7-", Found)
         Assert.Equal("No matches found", Search(Locator, "zebra"))
+        Assert.Contains("Chapter 6-Basic ANA Grading Techniques: Hits-2", Search(Locator, "luster x"))
+        Assert.Contains("Chapter 6-Basic ANA Grading Techniques: Hits-2", Search(Locator, "x-ray luster"))
+        Assert.Contains("Chapter 6-", Search(Locator, "what does luster look like under bright light when tilted"))
 
         Found = Search(Locator, "luster light")
         ClickOn(Locator.rtfMainBook, "Chapter 6-")
