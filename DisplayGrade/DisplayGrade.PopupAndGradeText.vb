@@ -152,13 +152,13 @@ Partial Public Class DisplayGrade
 
     Private Sub LoadTabs()
         Dim CmdStr As String
-        Dim FIO As Short
+        Dim FileNum As Short
         Dim i As Long
 		Try
-            FIO = 28
+            FileNum = 28
             ' Output mode replaces any existing PrintGrades.txt. If no category matches, the file
-            ' is left empty. Print below uses the literal 28, so it must stay equal to FIO.
-            FileOpen(FIO, Trim(MainDir) & "PrintGrades.txt", OpenMode.Output, OpenAccess.Default, OpenShare.Default, 1024)
+            ' is left empty.
+            FileOpen(FileNum, Trim(MainDir) & "PrintGrades.txt", OpenMode.Output, OpenAccess.Default, OpenShare.Default, 1024)
 
             ' Records form 30-record blocks starting at record 3. Block i covers records i to
             ' i+29, so i = 3 covers 3 to 32 and the next block starts at 33.
@@ -184,17 +184,17 @@ Partial Public Class DisplayGrade
                         DBGradeText.DBFileGet(j)
                         DBGraRecord = DBGradeText.GradeTextRec
                         GradingText(j - i) = Trim(DBGraRecord.GRText)
-                        If Trim(DBGraRecord.GRText) <> "-" Then Print(28, GradeNames(Val(DBGraRecord.GRGrade)) & vbCrLf & Trim(DBGraRecord.GRText) & vbCrLf)
+                        If Trim(DBGraRecord.GRText) <> "-" Then Print(FileNum, GradeNames(Val(DBGraRecord.GRGrade)) & vbCrLf & Trim(DBGraRecord.GRText) & vbCrLf)
                     Next j
                     ' Only the first matching block is used.
                     Exit For
                 End If
             Next i
-            FileClose(FIO)
+            FileClose(FileNum)
 		Catch ex As Exception
 			' The catch also closes the file so that file number 28 is released after a failed
 			' read or an out-of-range GradeNames index.
-			FileClose(FIO)
+			FileClose(FileNum)
 		End Try
 	End Sub
 

@@ -116,7 +116,7 @@ Public Class DisplayLocator
                         DisplayDocPtr.ScrollPosition = gblCurrentScroll
                         DisplayDocPtr.CurrentChap = gblCurrentChapter
                         DisplayDocPtr.MainDir = MainDir
-                        DisplayDocPtr.SmallTopicHeight = 64
+                        DisplayDocPtr.SmallTopicHeight = gblSmallTopicHeight
                         DisplayDocPtr.ReOpen = False
                         ' Passing the search words with ColorWords set lets the chapter window
                         ' mark the hits. The Index and other branches do not pass them.
@@ -185,7 +185,7 @@ Public Class DisplayLocator
                         DisplayDocPtr.MainDir = MainDir
                         DisplayDocPtr.Group = "Chapters"
                         DisplayDocPtr.ScrollPosition = gblCurrentScroll
-                        DisplayDocPtr.SmallTopicHeight = 64
+                        DisplayDocPtr.SmallTopicHeight = gblSmallTopicHeight
                         DisplayDocPtr.ReOpen = False
                         DisplayDocPtr.CurrentChap = gblCurrentChapter
                         DisplayDocPtr.Show()
@@ -252,7 +252,7 @@ Public Class DisplayLocator
                         DisplayDocPtr.MainDir = MainDir
                         DisplayDocPtr.ScrollPosition = gblCurrentScroll
                         DisplayDocPtr.CurrentChap = gblCurrentChapter
-                        DisplayDocPtr.SmallTopicHeight = 64
+                        DisplayDocPtr.SmallTopicHeight = gblSmallTopicHeight
                         DisplayDocPtr.ReOpen = False
                         DisplayDocPtr.Show()
 

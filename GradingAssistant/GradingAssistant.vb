@@ -203,7 +203,7 @@ Public Class GradingAssistant
 
 
     Private Sub SurvivalManual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Response As Short
+        Dim ChapterNum As Short
 
         'get directory of survival manual
         Try
@@ -241,9 +241,9 @@ Public Class GradingAssistant
             ' Index 0 is not used. Names 1 to 11 come from the first 11 items of the general
             ' group, which must hold at least 11 items or the loop throws.
             ReDim gblChapterNames(11)
-            For Response = 1 To 11
-                gblChapterNames(Response) = UBar.Groups(1).Items(Response - 1).Text
-            Next Response
+            For ChapterNum = 1 To 11
+                gblChapterNames(ChapterNum) = UBar.Groups(1).Items(ChapterNum - 1).Text
+            Next ChapterNum
 
             SMPref.DBFileGet(3)
 
@@ -442,7 +442,7 @@ Public Class GradingAssistant
                 DisWindow.Group = Me.UBar.ActiveItem.Group.Text
                 DisWindow.ReOpen = "False"
                 DisWindow.MainDir = gblMainDir
-                DisWindow.SmallTopicHeight = 64
+                DisWindow.SmallTopicHeight = gblSmallTopicHeight
                 DisWindow.CurrentChap = gblSelectedChapterVal
                 DisWindow.Show()
                 Exit Sub
@@ -590,7 +590,7 @@ Public Class GradingAssistant
         Dim YPosition As Single = 0.0
         Dim Printlog As String
         Dim SBar As String
-        Dim Response As Short
+        Dim FileNum As Short
 
         Count = 0
         XChars = e.MarginBounds.Left
@@ -635,21 +635,21 @@ Public Class GradingAssistant
 
                 Case "Text"
                     Try
-                        Response = 28
+                        FileNum = 28
                         ' File number 28 is opened with a 1024 record length, and the file is read
                         ' from the main folder.
                         ' It is opened on the first page only and stays open for the pages after it.
-                        If gblNumPages = 0 Then FileOpen(Response, Trim(gblMainDir) & "PrintGrades.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default, 1024)
+                        If gblNumPages = 0 Then FileOpen(FileNum, Trim(gblMainDir) & "PrintGrades.txt", OpenMode.Input, OpenAccess.Default, OpenShare.Default, 1024)
                         gblNumPages += 1
 
                         Count = 0
-                        Do While Not EOF(Response)
+                        Do While Not EOF(FileNum)
                             ' A page ends when two more lines would pass its bottom margin.
                             If YLines + ((Count + 2) * PrtFont.GetHeight(e.Graphics)) > e.MarginBounds.Bottom Then
                                 e.HasMorePages = True
                                 Exit Sub
                             End If
-                            Printlog = LineInput(Response)
+                            Printlog = LineInput(FileNum)
                             ' Lines of 72 or more characters are split once, into 71 characters
                             ' and the rest. A 100-character line prints as 71 and 29, and the rest
                             ' is not split again.
@@ -674,14 +674,14 @@ Public Class GradingAssistant
 
                         Loop
 
-                        FileClose(Response)
+                        FileClose(FileNum)
                         SBar = Printlog
 
                         e.HasMorePages = False ' Indicate that this is the last page of print.
 
                     Catch ex As Exception
                         ' File number 28 is closed here too, so a later print can open it again.
-                        FileClose(Response)
+                        FileClose(FileNum)
                         e.HasMorePages = False
                         Exit Sub
                     End Try
