@@ -4,9 +4,6 @@ Imports Microsoft.VisualBasic.DateAndTime
 
 Partial Public Class DisplayGrade
     Inherits DisplayWin.DisplayWin
-#Region " Windows Form Designer generated code "
-
-#End Region
 
 
     ''' <summary>

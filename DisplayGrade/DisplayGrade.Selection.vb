@@ -91,8 +91,6 @@ Partial Public Class DisplayGrade
     End Sub
 
     Private Sub UOptSide_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UOptSide.ValueChanged
-        Dim tmpstr As String
-
         Try
             If UOptSide.Value = 0 Then
                 LoadImages(True, UOptSide.Value)
@@ -104,22 +102,21 @@ Partial Public Class DisplayGrade
             ' Re-clicks the last chosen grade so the gallery reloads with the new side. The codes
             ' map ms→UPBG1 through ag→UPBG8. While LastSelectedPic is still "" nothing is
             ' re-clicked.
-            tmpstr = LastSelectedPic
-            If tmpstr = "ms" Then
+            If LastSelectedPic = "ms" Then
                 UPBG1_Click(UPBG1, e)
-            ElseIf tmpstr = "au" Then
+            ElseIf LastSelectedPic = "au" Then
                 UPBG1_Click(UPBG2, e)
-            ElseIf tmpstr = "ef" Then
+            ElseIf LastSelectedPic = "ef" Then
                 UPBG1_Click(UPBG3, e)
-            ElseIf tmpstr = "vf" Then
+            ElseIf LastSelectedPic = "vf" Then
                 UPBG1_Click(UPBG4, e)
-            ElseIf tmpstr = "ff" Then
+            ElseIf LastSelectedPic = "ff" Then
                 UPBG1_Click(UPBG5, e)
-            ElseIf tmpstr = "vg" Then
+            ElseIf LastSelectedPic = "vg" Then
                 UPBG1_Click(UPBG6, e)
-            ElseIf tmpstr = "gg" Then
+            ElseIf LastSelectedPic = "gg" Then
                 UPBG1_Click(UPBG7, e)
-            ElseIf tmpstr = "ag" Then
+            ElseIf LastSelectedPic = "ag" Then
                 UPBG1_Click(UPBG8, e)
             End If
             Exit Sub

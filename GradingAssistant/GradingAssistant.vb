@@ -361,8 +361,7 @@ Public Class GradingAssistant
             ' inside the loop does not disturb the loop.
             For Each Child As DisplayWin.DisplayWin In Me.MdiChildren
                 Try
-                    Dim CheckIt As Boolean = Child.CheckContents(Me.UBar.ActiveItem.Text)
-                    If CheckIt Then
+                    If Child.CheckContents(Me.UBar.ActiveItem.Text) Then
                         With Child
                             IsItOpen = True
                             .ReOpen = "True"
@@ -412,8 +411,7 @@ Public Class GradingAssistant
 
             For Each Child As DisplayWin.DisplayWin In Me.MdiChildren
                 Try
-                    Dim CheckIt As Boolean = Child.CheckContents(Me.UBar.ActiveItem.Text)
-                    If CheckIt Then
+                    If Child.CheckContents(Me.UBar.ActiveItem.Text) Then
                         With Child
                             IsItOpen = True
                             .ReOpen = "True"
@@ -461,8 +459,7 @@ Public Class GradingAssistant
 
             For Each Child As DisplayWin.DisplayWin In Me.MdiChildren
                 Try
-                    Dim CheckIt As Boolean = Child.CheckContents(Me.UBar.ActiveItem.Text)
-                    If CheckIt Then
+                    If Child.CheckContents(Me.UBar.ActiveItem.Text) Then
                         With Child
                             IsItOpen = True
                             .ReOpen = "True"
@@ -589,7 +586,6 @@ Public Class GradingAssistant
         Dim PrtFont As Font
         Dim YPosition As Single = 0.0
         Dim Printlog As String
-        Dim SBar As String
         Dim FileNum As Short
 
         Count = 0
@@ -675,7 +671,6 @@ Public Class GradingAssistant
                         Loop
 
                         FileClose(FileNum)
-                        SBar = Printlog
 
                         e.HasMorePages = False ' Indicate that this is the last page of print.
 
