@@ -14,7 +14,7 @@ Partial Public Class DisplayGrade
 		Dim i As Short
 		Dim Start, Ends As Integer
 		Dim LoopCount As Short
-		Dim TempState As Short
+		Dim RecordNum As Short
 		' Old layout: 16 records from the start record fill a 30-slot grade table. Slots that no
 		' record maps to keep "-".
 		ReDim GradingText(29)
@@ -23,13 +23,13 @@ Partial Public Class DisplayGrade
 		For LoopCount = 0 To 29
 			GradingText(LoopCount) = "-"
 		Next 
-		TempState = 0
+		RecordNum = 0
 		' Example: with start 100, records 100 to 115 are read. Record 100 goes to slot 18, and
 		' record 111 goes to slot 29.
 		For LoopCount = Start To Ends
 			DBGradeText.DBFileGet(LoopCount)
 			DBGraRecord = DBGradeText.GradeTextRec
-			Select Case TempState
+			Select Case RecordNum
 				Case 0
 					i = 18
 				Case 1
@@ -64,7 +64,7 @@ Partial Public Class DisplayGrade
 					i = 19
 			End Select
 			GradingText(i) = Trim(DBGraRecord.GRText)
-			TempState = TempState + 1
+			RecordNum = RecordNum + 1
 		Next 
 		' The coin type comes from the last record read.
 		UTECoinType.Text = Trim(DBGraRecord.GRType)
@@ -93,7 +93,7 @@ Partial Public Class DisplayGrade
 	
 	Private Sub UBReadNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UBReadNew.Click
 		Dim Start, Ends As Integer
-		Dim LoopCount, NodeCount As Long
+		Dim LoopCount, Slot As Long
 		ReDim GradingText(29)
 		Start = Val(Format(UTEStartRec.Text, "General Number"))
 		' New layout: 30 consecutive records map one-to-one to slots 0 to 29.
@@ -101,12 +101,12 @@ Partial Public Class DisplayGrade
 		For LoopCount = 0 To 29
 			GradingText(LoopCount) = "-"
 		Next 
-		NodeCount = 0
+		Slot = 0
 		For LoopCount = Start To Ends
 			NewDBGradeText.DBFileGet(LoopCount)
 			DBGraRecord = NewDBGradeText.GradeTextRec
-			GradingText(NodeCount) = Trim(DBGraRecord.GRText)
-			NodeCount = NodeCount + 1
+			GradingText(Slot) = Trim(DBGraRecord.GRText)
+			Slot = Slot + 1
 		Next 
 		UTECoinType.Text = Trim(DBGraRecord.GRType)
 	End Sub
@@ -117,27 +117,27 @@ Partial Public Class DisplayGrade
 	
 	Private Sub UBModifyNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UBModifyNew.Click
 		Dim Start, Ends As Integer
-		Dim LoopCount, NodeCount As Long
+		Dim LoopCount, Slot As Long
 		Start = Val(Format(UTEStartRec.Text, "General Number"))
 		' Overwrites the same 30 records that a new read uses. Fields other than type, text and
 		' grade keep whatever the last read or write left in DBGraRecord.
 		Ends = Start + 29
-		NodeCount = 0
+		Slot = 0
 		DBGraRecord.GRType = Trim(UTECoinType.Text)
 		For LoopCount = Start To Ends
 			DBGraRecord.GRType = Trim(UTECoinType.Text)
-			DBGraRecord.GRText = GradingText(NodeCount)
-			DBGraRecord.GRGrade = NodeCount
+			DBGraRecord.GRText = GradingText(Slot)
+			DBGraRecord.GRGrade = Slot
 			NewDBGradeText.DBFilePut(LoopCount, DBGraRecord)
-			NodeCount = NodeCount + 1
+			Slot = Slot + 1
 		Next 
 		UTECoinType.Text = Trim(DBGraRecord.GRType)
 	End Sub
 	
 	Public Sub UpdateTreeSelect()
 		
-		Dim CountOne As Short
-		Dim CountTwo As Short
+		Dim FamilyIndex As Short
+		Dim TypeIndex As Short
 		
 		Try
 			
@@ -145,16 +145,16 @@ Partial Public Class DisplayGrade
 				
 				' Only the third level under the first root is searched. The key match ignores
 				' case and surrounding spaces, and the first match wins.
-				For CountOne = 0 To UltraTree1.Nodes(0).Nodes.Count - 1
+				For FamilyIndex = 0 To UltraTree1.Nodes(0).Nodes.Count - 1
 					
-					For CountTwo = 0 To UltraTree1.Nodes(0).Nodes(CountOne).Nodes.Count - 1
+					For TypeIndex = 0 To UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes.Count - 1
 						
-						If Trim(UCase(UltraTree1.Nodes(0).Nodes(CountOne).Nodes(CountTwo).Key)) = Trim(UCase(MyStartType)) Then
+						If Trim(UCase(UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes(TypeIndex).Key)) = Trim(UCase(MyStartType)) Then
 							
 							UltraTree1.Nodes(0).Expanded = True
-							UltraTree1.Nodes(0).Nodes(CountOne).Expanded = True
-							UltraTree1.ActiveNode = UltraTree1.Nodes(0).Nodes(CountOne).Nodes(CountTwo)
-							UltraTree1.Nodes(0).Nodes(CountOne).Nodes(CountTwo).Selected = True
+							UltraTree1.Nodes(0).Nodes(FamilyIndex).Expanded = True
+							UltraTree1.ActiveNode = UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes(TypeIndex)
+							UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes(TypeIndex).Selected = True
 							Exit Sub
 							
 						End If

@@ -56,9 +56,9 @@ Partial Public Class DisplayGrade
 
     Private Sub UOptUserSelect_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UOptUserSelect.ValueChanged
 
-        Dim tmpGA As String
+        Dim ChosenPic As String
 
-        tmpGA = UOptUserSelect.Value
+        ChosenPic = UOptUserSelect.Value
         ' Slot 0 is the left panel and 1 the middle; Case Else takes 2 and any other value, so the
         ' right panel is the default.
         Select Case LastGallerySlot
@@ -66,24 +66,24 @@ Partial Public Class DisplayGrade
             Case 0
                 UBSelLeft.Visible = False
                 ' "us" means the user opens a picture file instead of a reference grade. Otherwise
-                ' tmpGA is the grade part of the file name, e.g. obverse with "ms63" gives binp\o
+                ' ChosenPic is the grade part of the file name, e.g. obverse with "ms63" gives binp\o
                 ' + SelectedCoinPic + "ms63.jpg".
-                If tmpGA <> "us" Then
+                If ChosenPic <> "us" Then
                     Try
                         ' Only the o and r folders are used here: UOptSide value 0 picks obverse,
                         ' any other value reverse. The .jpg is used only when it exists and UCEANA
                         ' is unchecked.
                         If UOptSide.Value = 0 Then
-                            If FileIO.FileSystem.FileExists(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".jpg") And (Not UCEANA.Checked) Then
-                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".jpg")
+                            If FileIO.FileSystem.FileExists(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".jpg") And (Not UCEANA.Checked) Then
+                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".jpg")
                             Else
-                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".bmp")
+                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".bmp")
                             End If
                         Else
-                            If FileIO.FileSystem.FileExists(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".jpg") And (Not UCEANA.Checked) Then
-                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".jpg")
+                            If FileIO.FileSystem.FileExists(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".jpg") And (Not UCEANA.Checked) Then
+                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".jpg")
                             Else
-                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".bmp")
+                                UPBGalLeft.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
@@ -101,24 +101,24 @@ Partial Public Class DisplayGrade
                     ' The tabs get the first two characters of the choice, so "ms63" passes "ms"
                     ' and "us" passes "us". Errors from loading the tabs are ignored, leaving the
                     ' picture already loaded.
-                    LoadTabsFromArray("Left", Mid(tmpGA, 1, 2))
+                    LoadTabsFromArray("Left", Mid(ChosenPic, 1, 2))
                 Catch ex As Exception
                 End Try
             Case 1
                 UBSelMid.Visible = False
-                If tmpGA <> "us" Then
+                If ChosenPic <> "us" Then
                     Try
                         If UOptSide.Value = 0 Then
-                            If FileIO.FileSystem.FileExists(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".jpg") And (Not UCEANA.Checked) Then
-                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".jpg")
+                            If FileIO.FileSystem.FileExists(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".jpg") And (Not UCEANA.Checked) Then
+                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".jpg")
                             Else
-                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".bmp")
+                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".bmp")
                             End If
                         Else
-                            If FileIO.FileSystem.FileExists(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".jpg") And (Not UCEANA.Checked) Then
-                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".jpg")
+                            If FileIO.FileSystem.FileExists(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".jpg") And (Not UCEANA.Checked) Then
+                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".jpg")
                             Else
-                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".bmp")
+                                UPBGalMid.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
@@ -133,24 +133,24 @@ Partial Public Class DisplayGrade
                     End Try
                 End If
                 Try
-                    LoadTabsFromArray("Mid", Mid(tmpGA, 1, 2))
+                    LoadTabsFromArray("Mid", Mid(ChosenPic, 1, 2))
                 Catch ex As Exception
                 End Try
             Case Else
                 UBSelRight.Visible = False
-                If tmpGA <> "us" Then
+                If ChosenPic <> "us" Then
                     Try
                         If UOptSide.Value = 0 Then
-                            If FileIO.FileSystem.FileExists(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".jpg") And (Not UCEANA.Checked) Then
-                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".jpg")
+                            If FileIO.FileSystem.FileExists(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".jpg") And (Not UCEANA.Checked) Then
+                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".jpg")
                             Else
-                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & tmpGA & ".bmp")
+                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\o" & SelectedCoinPic & ChosenPic & ".bmp")
                             End If
                         Else
-                            If FileIO.FileSystem.FileExists(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".jpg") And (Not UCEANA.Checked) Then
-                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".jpg")
+                            If FileIO.FileSystem.FileExists(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".jpg") And (Not UCEANA.Checked) Then
+                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".jpg")
                             Else
-                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & tmpGA & ".bmp")
+                                UPBGalRight.Image = System.Drawing.Image.FromFile(MainDir & "binp\r" & SelectedCoinPic & ChosenPic & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
@@ -165,7 +165,7 @@ Partial Public Class DisplayGrade
                     End Try
                 End If
                 Try
-                    LoadTabsFromArray("Right", Mid(tmpGA, 1, 2))
+                    LoadTabsFromArray("Right", Mid(ChosenPic, 1, 2))
                 Catch ex As Exception
                 End Try
         End Select

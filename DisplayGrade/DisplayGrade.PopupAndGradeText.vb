@@ -125,22 +125,22 @@ Partial Public Class DisplayGrade
 	End Sub
 
     ''' <summary>
-    ''' This handles MouseEnter despite its name. The popup opens only after a picture has been
-    ''' selected. The slot is recorded before Show so that ValueChanged knows which slot to fill.
+    ''' The popup opens only after a picture has been selected. The slot is recorded before Show
+    ''' so that ValueChanged knows which slot to fill.
     ''' </summary>
-    Private Sub UPBGalLeft_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPBGalLeft.MouseEnter
+    Private Sub UPBGalLeft_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPBGalLeft.MouseEnter
 		If LastSelectedPic <> "" Then
 			LastGallerySlot = 0
 			UPopupUserSelect.Show()
 		End If
 	End Sub
-    Private Sub UPBGalMid_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPBGalMid.MouseEnter
+    Private Sub UPBGalMid_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPBGalMid.MouseEnter
 		If LastSelectedPic <> "" Then
 			LastGallerySlot = 1
 			UPopupUserSelect.Show()
 		End If
 	End Sub
-    Private Sub UPBGalRight_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPBGalRight.MouseEnter
+    Private Sub UPBGalRight_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles UPBGalRight.MouseEnter
 		If LastSelectedPic <> "" Then
 			LastGallerySlot = 2
 			UPopupUserSelect.Show()
@@ -148,7 +148,7 @@ Partial Public Class DisplayGrade
 	End Sub
 
     Private Sub LoadTabs()
-        Dim CmdStr As String
+        Dim CoinTypeName As String
         Dim FileNum As Short
         Dim i As Long
 		Try
@@ -164,10 +164,10 @@ Partial Public Class DisplayGrade
                 DBGraRecord = DBGradeText.GradeTextRec
                 ' This needs an active node with a parent. Otherwise the exception is caught and
                 ' the file is closed.
-                CmdStr = Trim(UltraTree1.ActiveNode.Parent.Text) & ": " & Trim(UltraTree1.ActiveNode.Text)
+                CoinTypeName = Trim(UltraTree1.ActiveNode.Parent.Text) & ": " & Trim(UltraTree1.ActiveNode.Text)
                 ' The name is cut to 48 characters so it can match the stored GRType.
-                If Len(CmdStr) > 48 Then CmdStr = Mid(CmdStr, 1, 48)
-                If Trim(DBGraRecord.GRType) = CmdStr Then
+                If Len(CoinTypeName) > 48 Then CoinTypeName = Mid(CoinTypeName, 1, 48)
+                If Trim(DBGraRecord.GRType) = CoinTypeName Then
                     ReDim GradingText(29)
                     GradingText(0) = Trim(DBGraRecord.GRText)
                     For j As Long = i + 1 To i + 29

@@ -38,17 +38,17 @@ Partial Public Class DisplayGrade
             ' Only nodes two levels under the root are searched, without regard to case or
             ' surrounding spaces. The first match wins and ends the load.
             If MyStartType <> "" Then
-                For TpLCnt As Int16 = 0 To UltraTree1.Nodes(0).Nodes.Count - 1
-                    For TpRCnt As Int16 = 0 To UltraTree1.Nodes(0).Nodes(TpLCnt).Nodes.Count - 1
-                        If Trim(UCase(UltraTree1.Nodes(0).Nodes(TpLCnt).Nodes(TpRCnt).Key)) = Trim(UCase(MyStartType)) Then
+                For FamilyIndex As Int16 = 0 To UltraTree1.Nodes(0).Nodes.Count - 1
+                    For TypeIndex As Int16 = 0 To UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes.Count - 1
+                        If Trim(UCase(UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes(TypeIndex).Key)) = Trim(UCase(MyStartType)) Then
                             UltraTree1.Nodes(0).Expanded = True
-                            UltraTree1.Nodes(0).Nodes(TpLCnt).Expanded = True
-                            UltraTree1.ActiveNode = UltraTree1.Nodes(0).Nodes(TpLCnt).Nodes(TpRCnt)
-                            UltraTree1.Nodes(0).Nodes(TpLCnt).Nodes(TpRCnt).Selected = True
+                            UltraTree1.Nodes(0).Nodes(FamilyIndex).Expanded = True
+                            UltraTree1.ActiveNode = UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes(TypeIndex)
+                            UltraTree1.Nodes(0).Nodes(FamilyIndex).Nodes(TypeIndex).Selected = True
                             Exit Sub
                         End If
-                    Next TpRCnt
-                Next TpLCnt
+                    Next TypeIndex
+                Next FamilyIndex
             End If
         Catch ex As Exception
         End Try
@@ -214,7 +214,7 @@ Partial Public Class DisplayGrade
                 Handles UPBG1.Click, UPBG2.Click, UPBG3.Click, UPBG4.Click, _
     UPBG5.Click, UPBG6.Click, UPBG7.Click, UPBG8.Click
 
-        Dim tmpstr As String
+        Dim NearGrade As String
 
         Try
             UPBGalLeft.Image = sender.Image
@@ -231,29 +231,29 @@ Partial Public Class DisplayGrade
             Case 1
 
 
-                tmpstr = NearbyGrade(sender.tag, True)
+                NearGrade = NearbyGrade(sender.tag, True)
                 ' "xx" from NearbyGrade means there is no neighbouring grade, so the pane is
                 ' blanked instead.
-                If tmpstr <> "xx" Then
+                If NearGrade <> "xx" Then
                     Try
                         If UOptSide.Value = 0 Then
                             ' A file name is MainDir, "binp\", the side letter (o, r or s), the
                             ' coin key, the grade result and the extension. For key "k" and result
                             ' "vf" that gives binp\okvf.jpg. The JPG is used only if it exists and
                             ' UCEANA is unchecked, otherwise the BMP is loaded.
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         ElseIf UOptSide.Value = 2 Then
                             'memorial med, top is obverse, the s__te pic is a BMP so no consider for jpg
-                            UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & tmpstr & ".bmp")
+                            UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & NearGrade & ".bmp")
                         Else 'reverse
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalMid.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
@@ -261,7 +261,7 @@ Partial Public Class DisplayGrade
                     End Try
                     ' Only the first two characters of the nearby result are the tab's grade code.
                     ' The whole result still goes into the file name.
-                    LoadTabsFromArray("Mid", Mid$(tmpstr, 1, 2))
+                    LoadTabsFromArray("Mid", Mid$(NearGrade, 1, 2))
                 Else
                     UPBGalMid.Image = ""
                 End If
@@ -276,58 +276,58 @@ Partial Public Class DisplayGrade
                 ' In this arrangement the clicked grade sits in the middle, between its two
                 ' neighbours.
                 LoadTabsFromArray("Mid", sender.tag)
-                tmpstr = NearbyGrade(sender.tag, True)
-                If tmpstr <> "xx" Then
+                NearGrade = NearbyGrade(sender.tag, True)
+                If NearGrade <> "xx" Then
                     Try
                         If UOptSide.Value = 0 Then
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         ElseIf UOptSide.Value = 2 Then
                             'memorial med, top is obverse, the s__te pic is a BMP so no consider for jpg
-                            UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & tmpstr & ".bmp")
+                            UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & NearGrade & ".bmp")
                         Else 'reverse
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
                         UPBGalRight.Image = ""
                     End Try
-                    LoadTabsFromArray("Right", Mid$(tmpstr, 1, 2))
+                    LoadTabsFromArray("Right", Mid$(NearGrade, 1, 2))
                 Else
                     UPBGalRight.Image = ""
                 End If
 
                 ' The other neighbour replaces the clicked picture set in the left pane above. The
                 ' clipboard still holds the clicked picture.
-                tmpstr = NearbyGrade(sender.tag, False)
-                If tmpstr <> "xx" Then
+                NearGrade = NearbyGrade(sender.tag, False)
+                If NearGrade <> "xx" Then
                     Try
                         If UOptSide.Value = 0 Then
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         ElseIf UOptSide.Value = 2 Then
                             'memorial med, top is obverse, the s__te pic is a BMP so no consider for jpg
-                            UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & tmpstr & ".bmp")
+                            UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & NearGrade & ".bmp")
                         Else 'reverse
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalLeft.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
                         UPBGalLeft.Image = ""
                     End Try
-                    LoadTabsFromArray("Left", Mid$(tmpstr, 1, 2))
+                    LoadTabsFromArray("Left", Mid$(NearGrade, 1, 2))
                 Else
                     UPBGalLeft.Image = ""
                 End If
@@ -335,29 +335,29 @@ Partial Public Class DisplayGrade
             Case 5 'three pics
                 'ignore since same as case 1
             Case 6 'three pics - Mid puts
-                tmpstr = NearbyGrade(sender.tag, True)
-                If tmpstr <> "xx" Then
+                NearGrade = NearbyGrade(sender.tag, True)
+                If NearGrade <> "xx" Then
                     Try
                         If UOptSide.Value = 0 Then
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "o" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         ElseIf UOptSide.Value = 2 Then
                             'memorial med, top is obverse, the s__te pic is a BMP so no consider for jpg
-                            UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & tmpstr & ".bmp")
+                            UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "s" & SelectedCoinPic & NearGrade & ".bmp")
                         Else 'reverse
-                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg") And UCEANA.Checked = False) Then
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".jpg")
+                            If (FileIO.FileSystem.FileExists(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg") And UCEANA.Checked = False) Then
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".jpg")
                             Else
-                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & tmpstr & ".bmp")
+                                UPBGalRight.Image = Image.FromFile(MainDir & "binp\" & "r" & SelectedCoinPic & NearGrade & ".bmp")
                             End If
                         End If
                     Catch ex As Exception
                         UPBGalRight.Image = ""
                     End Try
-                    LoadTabsFromArray("Right", Mid$(tmpstr, 1, 2))
+                    LoadTabsFromArray("Right", Mid$(NearGrade, 1, 2))
                 Else
                     UPBGalRight.Image = ""
                 End If
