@@ -28,7 +28,7 @@ Partial Class DisplayLocator
     Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UBWordSearch As Infragistics.Win.Misc.UltraButton
     Friend WithEvents cmbTopic As System.Windows.Forms.ComboBox
-    Friend WithEvents pbSelector As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents UGBSelector As Infragistics.Win.Misc.UltraGroupBox
     Friend WithEvents UBBuildLocator As Infragistics.Win.Misc.UltraButton
     Friend WithEvents UBBuildWords As Infragistics.Win.Misc.UltraButton
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -39,7 +39,7 @@ Partial Class DisplayLocator
         Dim Appearance8 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance9 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Me.pbSelector = New Infragistics.Win.Misc.UltraGroupBox
+        Me.UGBSelector = New Infragistics.Win.Misc.UltraGroupBox
         Me.UBBuildWords = New Infragistics.Win.Misc.UltraButton
         Me.UBBuildLocator = New Infragistics.Win.Misc.UltraButton
         Me.cmbTopic = New System.Windows.Forms.ComboBox
@@ -50,35 +50,35 @@ Partial Class DisplayLocator
         Me.UltraLabel2 = New Infragistics.Win.Misc.UltraLabel
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel
         Me.rtfMainBook = New System.Windows.Forms.RichTextBox
-        CType(Me.pbSelector, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.pbSelector.SuspendLayout()
+        CType(Me.UGBSelector, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UGBSelector.SuspendLayout()
         Me.SuspendLayout()
         '
-        'pbSelector
+        'UGBSelector
         '
         Appearance5.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Appearance5.BackColor2 = System.Drawing.SystemColors.ActiveCaption
         Appearance5.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
         Appearance5.ForeColor = System.Drawing.Color.SeaGreen
-        Me.pbSelector.Appearance = Appearance5
-        Me.pbSelector.Controls.Add(Me.UBBuildWords)
-        Me.pbSelector.Controls.Add(Me.UBBuildLocator)
-        Me.pbSelector.Controls.Add(Me.cmbTopic)
-        Me.pbSelector.Controls.Add(Me.UBWordSearch)
-        Me.pbSelector.Controls.Add(Me.UltraLabel5)
-        Me.pbSelector.Controls.Add(Me.UltraLabel4)
-        Me.pbSelector.Controls.Add(Me.UltraLabel3)
-        Me.pbSelector.Controls.Add(Me.UltraLabel2)
-        Me.pbSelector.Controls.Add(Me.UltraLabel1)
-        Me.pbSelector.Dock = System.Windows.Forms.DockStyle.Top
-        Me.pbSelector.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pbSelector.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.pbSelector.Location = New System.Drawing.Point(0, 0)
-        Me.pbSelector.Name = "pbSelector"
-        Me.pbSelector.Size = New System.Drawing.Size(572, 208)
-        Me.pbSelector.SupportThemes = False
-        Me.pbSelector.TabIndex = 0
-        Me.pbSelector.Text = "Word Search"
+        Me.UGBSelector.Appearance = Appearance5
+        Me.UGBSelector.Controls.Add(Me.UBBuildWords)
+        Me.UGBSelector.Controls.Add(Me.UBBuildLocator)
+        Me.UGBSelector.Controls.Add(Me.cmbTopic)
+        Me.UGBSelector.Controls.Add(Me.UBWordSearch)
+        Me.UGBSelector.Controls.Add(Me.UltraLabel5)
+        Me.UGBSelector.Controls.Add(Me.UltraLabel4)
+        Me.UGBSelector.Controls.Add(Me.UltraLabel3)
+        Me.UGBSelector.Controls.Add(Me.UltraLabel2)
+        Me.UGBSelector.Controls.Add(Me.UltraLabel1)
+        Me.UGBSelector.Dock = System.Windows.Forms.DockStyle.Top
+        Me.UGBSelector.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UGBSelector.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.UGBSelector.Location = New System.Drawing.Point(0, 0)
+        Me.UGBSelector.Name = "UGBSelector"
+        Me.UGBSelector.Size = New System.Drawing.Size(572, 208)
+        Me.UGBSelector.SupportThemes = False
+        Me.UGBSelector.TabIndex = 0
+        Me.UGBSelector.Text = "Word Search"
         '
         'UBBuildWords
         '
@@ -188,10 +188,10 @@ Partial Class DisplayLocator
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(572, 546)
         Me.Controls.Add(Me.rtfMainBook)
-        Me.Controls.Add(Me.pbSelector)
+        Me.Controls.Add(Me.UGBSelector)
         Me.Name = "DisplayLocator"
-        CType(Me.pbSelector, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.pbSelector.ResumeLayout(False)
+        CType(Me.UGBSelector, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UGBSelector.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

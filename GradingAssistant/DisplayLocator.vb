@@ -15,9 +15,9 @@ Public Class DisplayLocator
     '*  
     '*
     '*****************************************************************************
-    Private Sub DisplayWin_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        ' LoadLocator runs only when CheckReOpen returns False. DisplayDoc_Closing sets ReOpen to
-        ' True.
+    Private Sub DisplayLocator_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' LoadLocator runs only when CheckReOpen returns False. DisplayLocator_Closing sets ReOpen
+        ' to True.
         If Not CheckReOpen() Then
             Call LoadLocator()
         End If
@@ -38,7 +38,7 @@ Public Class DisplayLocator
     '*  
     '*
     '*****************************************************************************
-    Private Sub DisplayDoc_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
+    Private Sub DisplayLocator_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
 
         ReOpen = True
     End Sub
@@ -291,12 +291,12 @@ Public Class DisplayLocator
 
             Select Case Contents
                 Case "Table of Contents"
-                    Dim BookMarkFlag As Boolean
+                    Dim HeadingShown As Boolean
                     rtfMainBook.Rtf = ""
-                    pbSelector.Height = 0
+                    UGBSelector.Height = 0
 
                     LocDB.DB_LocatorInit()
-                    BookMarkFlag = False
+                    HeadingShown = False
 
                     Dim i As Integer
                     ' Records 0 to 2 are not read as locators; entries start at record 3. The
@@ -310,7 +310,7 @@ Public Class DisplayLocator
                             ' title indented one tab, so link "0302" is a title and "0300" a
                             ' heading.
                             If Mid$(LocRecord.LocLinkStr, 3, 2) <> "00" Then 'title
-                                BookMarkFlag = False
+                                HeadingShown = False
 
                                 rtfMainBook.SelectionStart = Len(rtfMainBook.Text)
                                 rtfMainBook.SelectionColor = Color.MediumBlue
@@ -323,16 +323,16 @@ Public Class DisplayLocator
                                 ' at offset 1520 gives "[CDC03001520]".
                                 rtfMainBook.SelectedText = "[CDC" + Format$(LocRecord.LocChap, "00") + Format$(LocRecord.LocChar, "000000") + "]"
                             Else
-                                ' BookMarkFlag lets only the first heading of an unbroken run of
+                                ' HeadingShown lets only the first heading of an unbroken run of
                                 ' headings show; the next title clears it.
-                                If Not BookMarkFlag Then
+                                If Not HeadingShown Then
                                     rtfMainBook.SelectionStart = Len(rtfMainBook.Text)
                                     rtfMainBook.SelectionColor = Color.Maroon
                                     rtfMainBook.SelectedText = vbCrLf + vbCrLf + Trim(LocRecord.LocText)
                                     rtfMainBook.SelectionStart = Len(rtfMainBook.Text)
                                     rtfMainBook.SelectionColor = Color.White
                                     rtfMainBook.SelectedText = "[CDC" + Format$(LocRecord.LocChap, "00") + Format$(LocRecord.LocChar, "000000") + "]"
-                                    BookMarkFlag = True
+                                    HeadingShown = True
                                 End If
                             End If
 
@@ -348,12 +348,12 @@ Public Class DisplayLocator
                     Next
 
                 Case "Illustrations"
-                    Dim BookMarkFlag As Boolean
+                    Dim HeadingShown As Boolean
                     rtfMainBook.Rtf = ""
-                    pbSelector.Height = 0
+                    UGBSelector.Height = 0
 
                     LocDB.DB_LocatorInit()
-                    BookMarkFlag = False
+                    HeadingShown = False
 
                     Dim i As Integer
                     For i = 3 To LocDB.DBInfo.DBNumRecords - 1
@@ -371,28 +371,28 @@ Public Class DisplayLocator
                             ' record that is neither a "P" nor a heading clears the flag, so the
                             ' next heading shows again.
                             If Mid(LocRecord.LocLinkStr, 3, 2) = "00" Then 'title
-                                If Not BookMarkFlag Then
+                                If Not HeadingShown Then
                                     rtfMainBook.SelectionStart = Len(rtfMainBook.Text)
                                     rtfMainBook.SelectionColor = Color.Maroon
                                     rtfMainBook.SelectedText = vbCrLf + vbCrLf + Trim(LocRecord.LocText)
                                     rtfMainBook.SelectionStart = Len(rtfMainBook.Text)
                                     rtfMainBook.SelectionColor = Color.White
                                     rtfMainBook.SelectedText = "[CDC" + Format$(LocRecord.LocChap, "00") + Format$(LocRecord.LocChar, "000000") + "]"
-                                    BookMarkFlag = True
+                                    HeadingShown = True
                                 End If
                             Else
-                                BookMarkFlag = False
+                                HeadingShown = False
                             End If
 
                         Else
-                            BookMarkFlag = False
+                            HeadingShown = False
                         End If
 
                     Next
                 Case "Bookmarks"
 
                     rtfMainBook.Rtf = ""
-                    pbSelector.Height = 0
+                    UGBSelector.Height = 0
                     Dim BookDB As New BookMarks.BookMarks
                     Dim j As Integer
 
@@ -419,7 +419,7 @@ Public Class DisplayLocator
 
                     Next
                 Case "Index"
-                    pbSelector.Height = 0
+                    UGBSelector.Height = 0
                     ' The index is a prebuilt RTF file whose entries carry "[I" markers instead of
                     ' "[CDC" markers.
                     rtfMainBook.LoadFile(Trim(gblMainDir) + "bint\Index.bin", RichTextBoxStreamType.RichText)
@@ -428,8 +428,8 @@ Public Class DisplayLocator
                 Case "Word Search"
                     ' Only the Word Search view shows the search panel; the other views collapse
                     ' it to height 0.
-                    pbSelector.Height = 200
-                    pbSelector.Text = "Search String:"
+                    UGBSelector.Height = 200
+                    UGBSelector.Text = "Search String:"
                 Case Else
 
             End Select
@@ -457,11 +457,11 @@ Public Class DisplayLocator
         Dim j As Integer
         Dim k As Integer
         Dim c As Integer
-        Dim EndPos As Integer
+        Dim SecondLetter As Integer
         Dim StartEnd As Integer
         Dim SearchString As String
         Dim Currentinput As String
-        Dim OrFlag(8) As Boolean
+        Dim Required(8) As Boolean
         ' Rows are search words 1 to 8 and columns are chapters 1 to 25; index 0 in each dimension
         ' is not used. At most eight words fit.
         Dim NumChapWords(8, 25) As Integer
@@ -474,7 +474,7 @@ Public Class DisplayLocator
             rtfMainBook.Text = ""
             For i = 1 To 8
                 SearchWords(i) = ""
-                OrFlag(i) = False
+                Required(i) = False
                 For k = 1 To 25
                     NumChapWords(i, k) = 0
                 Next k
@@ -483,7 +483,7 @@ Public Class DisplayLocator
             NumSearchWords = 0
             Currentinput = ""
 
-            Dim noorflag As Boolean = False
+            Dim WordRequired As Boolean = False
             For i = 1 To Len(SearchString)
                 ' A space ends a word. Words of three or fewer characters are dropped together
                 ' with their "+" flag, but the last word is kept at any length.
@@ -493,17 +493,17 @@ Public Class DisplayLocator
                         NumSearchWords += 1
                         SearchWords(NumSearchWords) = Currentinput
                         Currentinput = ""
-                        OrFlag(NumSearchWords) = noorflag
-                        noorflag = False
+                        Required(NumSearchWords) = WordRequired
+                        WordRequired = False
                     Else
                         Currentinput = ""
-                        noorflag = False
+                        WordRequired = False
                     End If
                 Else                                     ' keep adding chars until done
                     ' A "+" anywhere in a word marks that word as required and is not kept in it.
                     ' "+morgan dollar" gives MORGAN, required, and DOLLAR.
                     If Mid(SearchString, i, 1) = "+" Then
-                        noorflag = True
+                        WordRequired = True
                     Else
                         Currentinput += UCase(Mid(SearchString, i, 1))
                     End If
@@ -515,39 +515,39 @@ Public Class DisplayLocator
                 NumSearchWords += 1
                 SearchWords(NumSearchWords) = Currentinput
                 Currentinput = ""
-                OrFlag(NumSearchWords) = noorflag
-                noorflag = False
+                Required(NumSearchWords) = WordRequired
+                WordRequired = False
             End If
 
             For i = 1 To NumSearchWords
 
                 ' Only words starting with A to Z are looked up, each first letter in its own
-                ' ".wrd" file under bint. The second character must also be A to Z for EndPos to
-                ' fall in 1 to 26.
+                ' ".wrd" file under bint. The second character must also be A to Z for SecondLetter
+                ' to fall in 1 to 26.
                 If Mid(SearchWords(i), 1, 1) >= "A" And Mid(SearchWords(i), 1, 1) <= "Z" And Mid(SearchWords(i), 2, 1) >= "A" And Mid(SearchWords(i), 2, 1) <= "Z" Then
                     Currentinput = Chr(Asc(Mid(SearchWords(i), 2, 1)) + i - 1)
                     DLWords.FileName = Mid(SearchWords(i), 1, 1)
                     DLWords.FileExt = ".wrd"
                     DLWords.MainDir = gblMainDir + "bint\"
-                    DLWords.DB_LocatorInit()
+                    DLWords.DB_WordInit()
                     DLWords.DBFileGetMaster()
 
                     MasterWordRec = DLWords.WordMasterRec
 
                     ' LetterMast(n) holds the first record of the words whose second letter is the
                     ' nth letter, or 0 when there is none. For MORGAN the second letter O gives
-                    ' EndPos 79 - 65 + 1 = 15.
-                    EndPos = Asc(Mid(SearchWords(i), 2, 1)) - 65 + 1
-                    FirstLetterStart = MasterWordRec.LetterMast(EndPos)
+                    ' SecondLetter 79 - 65 + 1 = 15.
+                    SecondLetter = Asc(Mid(SearchWords(i), 2, 1)) - 65 + 1
+                    FirstLetterStart = MasterWordRec.LetterMast(SecondLetter)
                     If FirstLetterStart = 0 Then
                     Else
                         FirstLetterEnd = DLWords.DBInfo.DBNumRecords
-                        If EndPos < 26 Then
-                            FirstLetterEnd = MasterWordRec.LetterMast(EndPos + 1)
+                        If SecondLetter < 26 Then
+                            FirstLetterEnd = MasterWordRec.LetterMast(SecondLetter + 1)
                         End If
                         ' The range ends where the next second letter that has words begins, or at
                         ' the record count when no later letter has any.
-                        For j = EndPos + 1 To 26  'Total array l - m
+                        For j = SecondLetter + 1 To 26  'Total array l - m
                             If MasterWordRec.LetterMast(j) <> 0 Then
                                 FirstLetterEnd = MasterWordRec.LetterMast(j)
                                 Exit For
@@ -616,7 +616,7 @@ NextOne:
                 ' A required word with no hits in a chapter zeroes every word's count for that
                 ' chapter, so only chapters holding all required words remain. This must run
                 ' before the rows are summed into row 1.
-                If OrFlag(i) Then
+                If Required(i) Then
                     For j = 1 To 25
                         If NumChapWords(i, j) = 0 Then
                             For k = 1 To 8
@@ -737,12 +737,12 @@ NextOne:
         Dim FirstLetterStart As Integer
         Dim FirstLetterEnd As Integer
         Dim FirstLetter As Integer
-        Dim EndPos As Integer
+        Dim SecondLetter As Integer
         Dim i As Long
         Dim j As Integer
         Dim k As Integer
         Dim c As Integer
-        Dim CurrentTotalPages As Long
+        Dim ChapterNum As Long
 
         Dim LastLetter As String
         Dim Word As WordSearch.WordSearch.WordRecord
@@ -750,7 +750,6 @@ NextOne:
         Dim NewLetterFiles(26) As Integer
         Dim CurrentWord As String
         Dim CurrentWrdDB As String
-        Dim CurrentWrdFile As Long
 
         Dim NewWord As WordSearch.WordSearch.WordRecord
         Dim StartEnd As Integer
@@ -768,14 +767,13 @@ NextOne:
 
         ' Each chapter file 1 to 11 is scanned in turn, and a word's WordCount slot for a chapter
         ' is the chapter number.
-        For CurrentTotalPages = 1 To 11
+        For ChapterNum = 1 To 11
             '***************************
-            rtfMainBook.LoadFile(gblMainDir + "bint\" + "Chapter " + Format$(CurrentTotalPages, "General Number") + ".bin")
+            rtfMainBook.LoadFile(gblMainDir + "bint\" + "Chapter " + Format$(ChapterNum, "General Number") + ".bin")
             ' Me.Text shows progress, updated with the character position about every 500
             ' characters.
             Slashes = 500
             CurrentWord = ""
-            CurrentWrdFile = CurrentTotalPages
             Me.Text = Format$(Len(rtfMainBook.Text), "000000")
             Me.Refresh()
 
@@ -801,17 +799,17 @@ NextOne:
                         ' CAlphabet(0) is a blank so that letter n maps to index n. MORGAN has
                         ' FirstLetter 13 and goes to the M file.
                         MainWRD.FileName = CAlphabet(FirstLetter)
-                        MainWRD.DB_LocatorInit()
+                        MainWRD.DB_WordInit()
                         MainWRD.DBFileGetMaster()
                         MasterWordRec = MainWRD.WordMasterRec
                         ' Second Letter compare to find 
-                        EndPos = Asc(Mid(CurrentWord, 2, 1)) - 65 + 1  'End position is the index to the second first letter of our current word
-                        FirstLetterStart = MasterWordRec.LetterMast(EndPos)     'First letter of second letter of the current word is the start of this binary search
+                        SecondLetter = Asc(Mid(CurrentWord, 2, 1)) - 65 + 1  'index to the second letter of our current word
+                        FirstLetterStart = MasterWordRec.LetterMast(SecondLetter)     'First letter of second letter of the current word is the start of this binary search
                         FirstLetterEnd = MainWRD.DBInfo.DBNumRecords        'Set up default end
-                        If EndPos < 26 Then                                 'if we havent hit end of alphabet
-                            FirstLetterEnd = MasterWordRec.LetterMast(EndPos + 1) ' Try to get length less time added
+                        If SecondLetter < 26 Then                                 'if we havent hit end of alphabet
+                            FirstLetterEnd = MasterWordRec.LetterMast(SecondLetter + 1) ' Try to get length less time added
                         End If
-                        For j = EndPos + 1 To 26  'Total array l - m        ' if not first record of end of alphabet have to check for Next record
+                        For j = SecondLetter + 1 To 26  'Total array l - m        ' if not first record of end of alphabet have to check for Next record
                             If MasterWordRec.LetterMast(j) <> 0 Then     'firstLetter of next letter found
                                 FirstLetterEnd = MasterWordRec.LetterMast(j)
                                 Exit For
@@ -850,7 +848,7 @@ NextOne:
                                 Case 0  '  current word matches seach word
                                     ' A word already present only has its count for this chapter
                                     ' raised and written back in place.
-                                    Word.WordCount(CurrentWrdFile) += 1                     ' inc the wordcount and save
+                                    Word.WordCount(ChapterNum) += 1                     ' inc the wordcount and save
                                     MainWRD.DBFilePut(Word, j)
                                     GoTo NoLetters
                                 Case 1
@@ -866,21 +864,21 @@ NextOne:
                                     For iCount = 0 To 26
                                         NewWord.WordCount(iCount) = 0
                                     Next iCount
-                                    NewWord.WordCount(CurrentWrdFile) = 1
+                                    NewWord.WordCount(ChapterNum) = 1
                                     MainWRD.DBFilePut(NewWord, j)
 
                                     ' Every later letter pair now starts one record further on, so
                                     ' each nonzero start moves up by 1; pairs with no words stay
                                     ' 0.
-                                    For k = EndPos + 1 To 26  'Total array l - m
+                                    For k = SecondLetter + 1 To 26  'Total array l - m
                                         If MasterWordRec.LetterMast(k) <> 0 Then
                                             MasterWordRec.LetterMast(k) += 1
                                         End If
                                     Next k
                                     ' The first word stored for a letter pair sets that pair's
                                     ' start record.
-                                    If MasterWordRec.LetterMast(EndPos) = 0 Then
-                                        MasterWordRec.LetterMast(EndPos) = j
+                                    If MasterWordRec.LetterMast(SecondLetter) = 0 Then
+                                        MasterWordRec.LetterMast(SecondLetter) = j
                                     End If
                                     ' The record count and the master record are saved after the
                                     ' shift so that later lookups see the new ranges.
@@ -902,20 +900,20 @@ NextOne:
                         For iCount = 0 To 26
                             NewWord.WordCount(iCount) = 0
                         Next iCount
-                        NewWord.WordCount(CurrentWrdFile) = 1
+                        NewWord.WordCount(ChapterNum) = 1
                         For k = MainWRD.DBInfo.DBNumRecords - 1 To FirstLetterEnd Step -1
                             MainWRD.DBFileGet(k)
                             Word = MainWRD.WordRec
                             MainWRD.DBFilePut(Word, k + 1)
                         Next k
                         MainWRD.DBFilePut(NewWord, FirstLetterEnd)
-                        For k = EndPos + 1 To 26  'Total array l - m
+                        For k = SecondLetter + 1 To 26  'Total array l - m
                             If MasterWordRec.LetterMast(k) > 0 Then
                                 MasterWordRec.LetterMast(k) += 1
                             End If
                         Next k
-                        If MasterWordRec.LetterMast(EndPos) = 0 Then
-                            MasterWordRec.LetterMast(EndPos) = FirstLetterEnd
+                        If MasterWordRec.LetterMast(SecondLetter) = 0 Then
+                            MasterWordRec.LetterMast(SecondLetter) = FirstLetterEnd
                         End If
                         MainWRD.IncNumRecords()
                         MainWRD.DBFilePutMaster(MasterWordRec)
@@ -933,7 +931,7 @@ NoLetters:
                 End If
             Next i
 
-        Next CurrentTotalPages
+        Next ChapterNum
 
 
     End Sub

@@ -25,7 +25,7 @@ Namespace Global.WordSearch
         Public WordRec As WordRecord
         Public WordMasterRec As WordMasterRecord
 
-        Public Sub DB_LocatorInit()
+        Public Sub DB_WordInit()
             If OpenFile(FileName & FileExt, Grading_Assistant.gblWordRecLength) Then
                 Dim Master As WordMasterRecord
                 ReDim Master.LetterMast(26)
