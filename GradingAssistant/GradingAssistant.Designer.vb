@@ -14,39 +14,39 @@ Partial Class GradingAssistant
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
     Friend WithEvents UBar As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFile As System.Windows.Forms.MenuItem
     Friend WithEvents mnuMain As System.Windows.Forms.MainMenu
     Friend WithEvents mnuChapters As System.Windows.Forms.MenuItem
     Friend WithEvents UltraPopupControlContainer1 As Infragistics.Win.Misc.UltraPopupControlContainer
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuUserInstructions As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPreferences As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOneWindow As System.Windows.Forms.MenuItem
     Friend WithEvents UPInstruct As Infragistics.Win.Misc.UltraPopupControlContainer
-    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPrintPicture As System.Windows.Forms.MenuItem
     Friend WithEvents PDoc As System.Drawing.Printing.PrintDocument
-    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem9 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem10 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem11 As System.Windows.Forms.MenuItem
-    Friend WithEvents UBAbout As Infragistics.Win.Misc.UltraExpandableGroupBox
+    Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuVersion As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAuthors As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAboutSeparator As System.Windows.Forms.MenuItem
+    Friend WithEvents UEGBAbout As Infragistics.Win.Misc.UltraExpandableGroupBox
     Friend WithEvents UltraExpandableGroupBoxPanel1 As Infragistics.Win.Misc.UltraExpandableGroupBoxPanel
     Friend WithEvents rtfUserInstruct As System.Windows.Forms.RichTextBox
     Friend WithEvents UBInstruction As Infragistics.Win.Misc.UltraButton
     Friend WithEvents UBOK As Infragistics.Win.Misc.UltraButton
     Friend WithEvents UltraToolTipManager1 As Infragistics.Win.UltraWinToolTip.UltraToolTipManager
-    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuPrintGradingText As System.Windows.Forms.MenuItem
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents MenuItem12 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem13 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem14 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem15 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem16 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem17 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem18 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem19 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem20 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem21 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTextColor As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuFontSize As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuLarger As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuSmaller As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuBlack As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDarkBlue As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDarkRed As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDarkOrange As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDarkPurple As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuWhite As System.Windows.Forms.MenuItem
     'Required by the Windows Form Designer
     'Do not modify the following code.  It can be modified using the Windows Form
     'Designer.  
@@ -81,32 +81,32 @@ Partial Class GradingAssistant
         Me.UBar = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar()
         Me.Splitter1 = New System.Windows.Forms.Splitter()
         Me.mnuMain = New System.Windows.Forms.MainMenu(Me.components)
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem5 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem7 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem6 = New System.Windows.Forms.MenuItem()
+        Me.mnuFile = New System.Windows.Forms.MenuItem()
+        Me.mnuExit = New System.Windows.Forms.MenuItem()
+        Me.mnuPrintPicture = New System.Windows.Forms.MenuItem()
+        Me.mnuPrintGradingText = New System.Windows.Forms.MenuItem()
         Me.mnuChapters = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem4 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem12 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem16 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem17 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem18 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem19 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem20 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem21 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem13 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem14 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem15 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem8 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem9 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem11 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem10 = New System.Windows.Forms.MenuItem()
+        Me.mnuUserInstructions = New System.Windows.Forms.MenuItem()
+        Me.mnuPreferences = New System.Windows.Forms.MenuItem()
+        Me.mnuOneWindow = New System.Windows.Forms.MenuItem()
+        Me.mnuTextColor = New System.Windows.Forms.MenuItem()
+        Me.mnuBlack = New System.Windows.Forms.MenuItem()
+        Me.mnuDarkBlue = New System.Windows.Forms.MenuItem()
+        Me.mnuDarkRed = New System.Windows.Forms.MenuItem()
+        Me.mnuDarkOrange = New System.Windows.Forms.MenuItem()
+        Me.mnuDarkPurple = New System.Windows.Forms.MenuItem()
+        Me.mnuWhite = New System.Windows.Forms.MenuItem()
+        Me.mnuFontSize = New System.Windows.Forms.MenuItem()
+        Me.mnuLarger = New System.Windows.Forms.MenuItem()
+        Me.mnuSmaller = New System.Windows.Forms.MenuItem()
+        Me.mnuAbout = New System.Windows.Forms.MenuItem()
+        Me.mnuVersion = New System.Windows.Forms.MenuItem()
+        Me.mnuAboutSeparator = New System.Windows.Forms.MenuItem()
+        Me.mnuAuthors = New System.Windows.Forms.MenuItem()
         Me.UltraPopupControlContainer1 = New Infragistics.Win.Misc.UltraPopupControlContainer(Me.components)
         Me.UPInstruct = New Infragistics.Win.Misc.UltraPopupControlContainer(Me.components)
         Me.PDoc = New System.Drawing.Printing.PrintDocument()
-        Me.UBAbout = New Infragistics.Win.Misc.UltraExpandableGroupBox()
+        Me.UEGBAbout = New Infragistics.Win.Misc.UltraExpandableGroupBox()
         Me.UltraExpandableGroupBoxPanel1 = New Infragistics.Win.Misc.UltraExpandableGroupBoxPanel()
         Me.UBInstruction = New Infragistics.Win.Misc.UltraButton()
         Me.UBOK = New Infragistics.Win.Misc.UltraButton()
@@ -114,8 +114,8 @@ Partial Class GradingAssistant
         Me.UltraToolTipManager1 = New Infragistics.Win.UltraWinToolTip.UltraToolTipManager(Me.components)
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
         CType(Me.UBar, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.UBAbout, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.UBAbout.SuspendLayout()
+        CType(Me.UEGBAbout, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UEGBAbout.SuspendLayout()
         Me.UltraExpandableGroupBoxPanel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -183,28 +183,28 @@ Partial Class GradingAssistant
         '
         'mnuMain
         '
-        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.mnuChapters, Me.MenuItem2, Me.MenuItem3, Me.MenuItem8})
+        Me.mnuMain.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuChapters, Me.mnuUserInstructions, Me.mnuPreferences, Me.mnuAbout})
         '
-        'MenuItem1
+        'mnuFile
         '
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem5, Me.MenuItem7, Me.MenuItem6})
-        Me.MenuItem1.Text = "File"
+        Me.mnuFile.Index = 0
+        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuExit, Me.mnuPrintPicture, Me.mnuPrintGradingText})
+        Me.mnuFile.Text = "File"
         '
-        'MenuItem5
+        'mnuExit
         '
-        Me.MenuItem5.Index = 0
-        Me.MenuItem5.Text = "Exit"
+        Me.mnuExit.Index = 0
+        Me.mnuExit.Text = "Exit"
         '
-        'MenuItem7
+        'mnuPrintPicture
         '
-        Me.MenuItem7.Index = 1
-        Me.MenuItem7.Text = "Print Selected Picture"
+        Me.mnuPrintPicture.Index = 1
+        Me.mnuPrintPicture.Text = "Print Selected Picture"
         '
-        'MenuItem6
+        'mnuPrintGradingText
         '
-        Me.MenuItem6.Index = 2
-        Me.MenuItem6.Text = "Print Grading Text for Current Coin Type"
+        Me.mnuPrintGradingText.Index = 2
+        Me.mnuPrintGradingText.Text = "Print Grading Text for Current Coin Type"
         '
         'mnuChapters
         '
@@ -212,94 +212,94 @@ Partial Class GradingAssistant
         Me.mnuChapters.MdiList = True
         Me.mnuChapters.Text = "Window"
         '
-        'MenuItem2
+        'mnuUserInstructions
         '
-        Me.MenuItem2.Index = 2
-        Me.MenuItem2.Text = "User Instructions"
+        Me.mnuUserInstructions.Index = 2
+        Me.mnuUserInstructions.Text = "User Instructions"
         '
-        'MenuItem3
+        'mnuPreferences
         '
-        Me.MenuItem3.Index = 3
-        Me.MenuItem3.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4, Me.MenuItem12, Me.MenuItem13})
-        Me.MenuItem3.Text = "User Preferences"
+        Me.mnuPreferences.Index = 3
+        Me.mnuPreferences.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOneWindow, Me.mnuTextColor, Me.mnuFontSize})
+        Me.mnuPreferences.Text = "User Preferences"
         '
-        'MenuItem4
+        'mnuOneWindow
         '
-        Me.MenuItem4.Index = 0
-        Me.MenuItem4.Text = "Display only one window at a time (if checked)"
+        Me.mnuOneWindow.Index = 0
+        Me.mnuOneWindow.Text = "Display only one window at a time (if checked)"
         '
-        'MenuItem12
+        'mnuTextColor
         '
-        Me.MenuItem12.Index = 1
-        Me.MenuItem12.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem16, Me.MenuItem17, Me.MenuItem18, Me.MenuItem19, Me.MenuItem20, Me.MenuItem21})
-        Me.MenuItem12.Text = "Change Grading Text Color"
+        Me.mnuTextColor.Index = 1
+        Me.mnuTextColor.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuBlack, Me.mnuDarkBlue, Me.mnuDarkRed, Me.mnuDarkOrange, Me.mnuDarkPurple, Me.mnuWhite})
+        Me.mnuTextColor.Text = "Change Grading Text Color"
         '
-        'MenuItem16
+        'mnuBlack
         '
-        Me.MenuItem16.Index = 0
-        Me.MenuItem16.Text = "Black"
+        Me.mnuBlack.Index = 0
+        Me.mnuBlack.Text = "Black"
         '
-        'MenuItem17
+        'mnuDarkBlue
         '
-        Me.MenuItem17.Index = 1
-        Me.MenuItem17.Text = "Dark Blue"
+        Me.mnuDarkBlue.Index = 1
+        Me.mnuDarkBlue.Text = "Dark Blue"
         '
-        'MenuItem18
+        'mnuDarkRed
         '
-        Me.MenuItem18.Index = 2
-        Me.MenuItem18.Text = "Dark Red"
+        Me.mnuDarkRed.Index = 2
+        Me.mnuDarkRed.Text = "Dark Red"
         '
-        'MenuItem19
+        'mnuDarkOrange
         '
-        Me.MenuItem19.Index = 3
-        Me.MenuItem19.Text = "Dark Orange"
+        Me.mnuDarkOrange.Index = 3
+        Me.mnuDarkOrange.Text = "Dark Orange"
         '
-        'MenuItem20
+        'mnuDarkPurple
         '
-        Me.MenuItem20.Index = 4
-        Me.MenuItem20.Text = "Dark Purple"
+        Me.mnuDarkPurple.Index = 4
+        Me.mnuDarkPurple.Text = "Dark Purple"
         '
-        'MenuItem21
+        'mnuWhite
         '
-        Me.MenuItem21.Index = 5
-        Me.MenuItem21.Text = "White"
+        Me.mnuWhite.Index = 5
+        Me.mnuWhite.Text = "White"
         '
-        'MenuItem13
+        'mnuFontSize
         '
-        Me.MenuItem13.Index = 2
-        Me.MenuItem13.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem14, Me.MenuItem15})
-        Me.MenuItem13.Text = "Change Grading Text Font Size"
+        Me.mnuFontSize.Index = 2
+        Me.mnuFontSize.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuLarger, Me.mnuSmaller})
+        Me.mnuFontSize.Text = "Change Grading Text Font Size"
         '
-        'MenuItem14
+        'mnuLarger
         '
-        Me.MenuItem14.Index = 0
-        Me.MenuItem14.Text = "Larger"
+        Me.mnuLarger.Index = 0
+        Me.mnuLarger.Text = "Larger"
         '
-        'MenuItem15
+        'mnuSmaller
         '
-        Me.MenuItem15.Index = 1
-        Me.MenuItem15.Text = "Smaller"
+        Me.mnuSmaller.Index = 1
+        Me.mnuSmaller.Text = "Smaller"
         '
-        'MenuItem8
+        'mnuAbout
         '
-        Me.MenuItem8.Index = 4
-        Me.MenuItem8.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem9, Me.MenuItem11, Me.MenuItem10})
-        Me.MenuItem8.Text = "About"
+        Me.mnuAbout.Index = 4
+        Me.mnuAbout.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuVersion, Me.mnuAboutSeparator, Me.mnuAuthors})
+        Me.mnuAbout.Text = "About"
         '
-        'MenuItem9
+        'mnuVersion
         '
-        Me.MenuItem9.Index = 0
-        Me.MenuItem9.Text = "The Grading Assistant V4.0"
+        Me.mnuVersion.Index = 0
+        Me.mnuVersion.Text = "The Grading Assistant V4.0"
         '
-        'MenuItem11
+        'mnuAboutSeparator
         '
-        Me.MenuItem11.Index = 1
-        Me.MenuItem11.Text = "-"
+        Me.mnuAboutSeparator.Index = 1
+        Me.mnuAboutSeparator.Text = "-"
         '
-        'MenuItem10
+        'mnuAuthors
         '
-        Me.MenuItem10.Index = 2
-        Me.MenuItem10.Text = "The Authors"
+        Me.mnuAuthors.Index = 2
+        Me.mnuAuthors.Text = "The Authors"
         '
         'UltraPopupControlContainer1
         '
@@ -309,19 +309,19 @@ Partial Class GradingAssistant
         '
         Me.UPInstruct.PreferredDropDownSize = New System.Drawing.Size(0, 0)
         '
-        'UBAbout
+        'UEGBAbout
         '
         Appearance2.BackColor = System.Drawing.Color.SkyBlue
         Appearance2.BackColor2 = System.Drawing.Color.RoyalBlue
         Appearance2.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
-        Me.UBAbout.Appearance = Appearance2
-        Me.UBAbout.BorderStyle = CType(4, Infragistics.Win.Misc.GroupBoxBorderStyle)
-        Me.UBAbout.Controls.Add(Me.UltraExpandableGroupBoxPanel1)
-        Me.UBAbout.ExpandedSize = New System.Drawing.Size(472, 432)
-        Me.UBAbout.Location = New System.Drawing.Point(280, 16)
-        Me.UBAbout.Name = "UBAbout"
-        Me.UBAbout.Size = New System.Drawing.Size(472, 496)
-        Me.UBAbout.TabIndex = 8
+        Me.UEGBAbout.Appearance = Appearance2
+        Me.UEGBAbout.BorderStyle = CType(4, Infragistics.Win.Misc.GroupBoxBorderStyle)
+        Me.UEGBAbout.Controls.Add(Me.UltraExpandableGroupBoxPanel1)
+        Me.UEGBAbout.ExpandedSize = New System.Drawing.Size(472, 432)
+        Me.UEGBAbout.Location = New System.Drawing.Point(280, 16)
+        Me.UEGBAbout.Name = "UEGBAbout"
+        Me.UEGBAbout.Size = New System.Drawing.Size(472, 496)
+        Me.UEGBAbout.TabIndex = 8
         '
         'UltraExpandableGroupBoxPanel1
         '
@@ -371,7 +371,7 @@ Partial Class GradingAssistant
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(952, 665)
-        Me.Controls.Add(Me.UBAbout)
+        Me.Controls.Add(Me.UEGBAbout)
         Me.Controls.Add(Me.Splitter1)
         Me.Controls.Add(Me.UBar)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -381,8 +381,8 @@ Partial Class GradingAssistant
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Grading Assistant - The Official ANA Grading  Standards"
         CType(Me.UBar, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.UBAbout, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.UBAbout.ResumeLayout(False)
+        CType(Me.UEGBAbout, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UEGBAbout.ResumeLayout(False)
         Me.UltraExpandableGroupBoxPanel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 

@@ -30,7 +30,7 @@ Public Class GradingAssistant
     End Sub
 
     Private Sub UBOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBOK.Click
-        UBAbout.Hide()
+        UEGBAbout.Hide()
     End Sub
 
     Private Sub UBInstruction_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UBInstruction.Click
@@ -38,41 +38,41 @@ Public Class GradingAssistant
         rtfUserInstruct.Focus()
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub mnuUserInstructions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUserInstructions.Click
         Try
             rtfUserInstruct.LoadFile(gblMainDir & "bint\User Instructions.bin", RichTextBoxStreamType.RichText)
-            UBAbout.Show()
+            UEGBAbout.Show()
             rtfUserInstruct.Focus()
         Catch ex As Exception
             errSM.DisplayMsg(1, 0)
         End Try
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+    Private Sub mnuOneWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOneWindow.Click
         ' MenuItem does not toggle Checked by itself, so the state is flipped here before it is
         ' saved and copied to the global.
-        If MenuItem4.Checked Then
-            MenuItem4.Checked = False
+        If mnuOneWindow.Checked Then
+            mnuOneWindow.Checked = False
         Else
-            MenuItem4.Checked = True
+            mnuOneWindow.Checked = True
         End If
         Try
-            UserPrefRec.ULogics(0) = MenuItem4.Checked
+            UserPrefRec.ULogics(0) = mnuOneWindow.Checked
             SMPref.DBFilePut(3, UserPrefRec)
-            gblOneChapterOnly = MenuItem4.Checked
+            gblOneChapterOnly = mnuOneWindow.Checked
 
         Catch ex As Exception
             errSM.DisplayMsg(4, 0)
         End Try
     End Sub
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         ' Close runs first so the Closing handler saves the layout before End stops the process.
         Me.Close()
         End
     End Sub
 
-    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+    Private Sub mnuPrintGradingText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrintGradingText.Click
         gblNumPages = 0
         Try
             PrintMode = "Text"
@@ -82,7 +82,7 @@ Public Class GradingAssistant
         End Try
     End Sub
 
-    Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
+    Private Sub mnuPrintPicture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrintPicture.Click
         gblNumPages = 0
         Try
             PrintMode = "Picture"
@@ -92,27 +92,27 @@ Public Class GradingAssistant
         End Try
     End Sub
 
-    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
+    Private Sub mnuVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVersion.Click
         Try
             rtfUserInstruct.LoadFile(gblMainDir & "bint\about.bin", RichTextBoxStreamType.RichText)
-            UBAbout.Show()
+            UEGBAbout.Show()
             rtfUserInstruct.Focus()
         Catch ex As Exception
             errSM.DisplayMsg(1, 0)
         End Try
     End Sub
 
-    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
+    Private Sub mnuAuthors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthors.Click
         Try
             rtfUserInstruct.LoadFile(gblMainDir & "bint\author.bin", RichTextBoxStreamType.RichText)
-            UBAbout.Show()
+            UEGBAbout.Show()
             rtfUserInstruct.Focus()
         Catch ex As Exception
             errSM.DisplayMsg(1, 0)
         End Try
     End Sub
 
-    Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
+    Private Sub mnuBlack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBlack.Click
         ' The stored index (0 to 5 across these handlers) is what the Load handler maps back to a
         ' color.
         TextFontColor = Color.Black
@@ -120,37 +120,37 @@ Public Class GradingAssistant
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
+    Private Sub mnuDarkBlue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDarkBlue.Click
         TextFontColor = Color.RoyalBlue
         UserPrefRec.UWindowLimits(3, 1) = 1
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
+    Private Sub mnuDarkRed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDarkRed.Click
         TextFontColor = Color.DarkRed
         UserPrefRec.UWindowLimits(3, 1) = 2
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
+    Private Sub mnuDarkOrange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDarkOrange.Click
         TextFontColor = Color.DarkOrange
         UserPrefRec.UWindowLimits(3, 1) = 3
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
+    Private Sub mnuDarkPurple_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDarkPurple.Click
         TextFontColor = Color.DarkOrchid
         UserPrefRec.UWindowLimits(3, 1) = 4
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
+    Private Sub mnuWhite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWhite.Click
         TextFontColor = Color.AntiqueWhite
         UserPrefRec.UWindowLimits(3, 1) = 5
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
+    Private Sub mnuLarger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLarger.Click
         ' The menu keeps the size within 5 to 18, the same range accepted at load.
         TextFontSize = TextFontSize + 1
         If TextFontSize > 18 Then
@@ -160,7 +160,7 @@ Public Class GradingAssistant
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
+    Private Sub mnuSmaller_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSmaller.Click
         TextFontSize = TextFontSize - 1
         If TextFontSize < 5 Then
             TextFontSize = 5
@@ -169,7 +169,7 @@ Public Class GradingAssistant
         SMPref.DBFilePut(3, UserPrefRec)
     End Sub
 
-    Public Sub UltraExplorerBar1_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles UBar.ItemClick
+    Public Sub UBar_ItemClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles UBar.ItemClick
         Try
             gblSelectedChapter = UBar.ActiveItem.Tag
             GroupName = UBar.ActiveItem.Group.Text
@@ -225,7 +225,7 @@ Public Class GradingAssistant
             UBar.Groups(1).Expanded = True
             UBar.Groups(2).Expanded = True
             rtfUserInstruct.LoadFile(gblMainDir & "bint\about.bin", RichTextBoxStreamType.RichText)
-            UBAbout.Show()
+            UEGBAbout.Show()
             SMPref.MainDir = gblMainDir
             SMPref.DBInit()
             ' In this class, row 0 of UWindowLimits holds the main window layout, row 3 column 0
@@ -249,7 +249,7 @@ Public Class GradingAssistant
 
             UserPrefRec = SMPref.UserRec
 
-            ' These indexes must match the ones saved by MenuItem16 through MenuItem21; any other
+            ' These indexes must match the ones saved by mnuBlack through mnuWhite; any other
             ' stored value falls back to black.
             Select Case UserPrefRec.UWindowLimits(3, 1)
                 Case 0
@@ -277,8 +277,8 @@ Public Class GradingAssistant
                 TextFontSize = 8
 
             End If
-            MenuItem4.Checked = UserPrefRec.ULogics(0)
-            gblOneChapterOnly = MenuItem4.Checked
+            mnuOneWindow.Checked = UserPrefRec.ULogics(0)
+            gblOneChapterOnly = mnuOneWindow.Checked
             ' A saved width of 0 means there is no saved layout yet. The defaults (800 by 600 at
             ' 0,0, bar 200 wide) are written at once, so later loads read them back.
             If UserPrefRec.UWindowLimits(0, 2) = 0 Then
@@ -343,7 +343,7 @@ Public Class GradingAssistant
 
     Private Sub UBInstruction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         UPInstruct.Show()
-        UBAbout.Hide()
+        UEGBAbout.Hide()
         Try
             rtfUserInstruct.LoadFile(gblMainDir & "bint\User Instructions.rtf", RichTextBoxStreamType.RichText)
             rtfUserInstruct.Focus()
@@ -372,7 +372,7 @@ Public Class GradingAssistant
                         ' With the one-window option on, every child whose contents differ is
                         ' closed. A matching child is reused with ReOpen set to "True" instead of
                         ' opening a new window.
-                        If MenuItem4.Checked = True Then
+                        If mnuOneWindow.Checked = True Then
                             Child.Close()
 
                         End If
@@ -419,7 +419,7 @@ Public Class GradingAssistant
 
                         End With
                     Else
-                        If MenuItem4.Checked = True Then
+                        If mnuOneWindow.Checked = True Then
                             Child.Close()
 
                         End If
@@ -469,7 +469,7 @@ Public Class GradingAssistant
                             Exit For
                         End With
                     Else
-                        If MenuItem4.Checked = True Then
+                        If mnuOneWindow.Checked = True Then
                             Child.Close()
 
                         End If
@@ -566,12 +566,12 @@ Public Class GradingAssistant
     End Sub
 
     Private Sub UGAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        UBAbout.Hide()
+        UEGBAbout.Hide()
     End Sub
 
     Private Sub UBOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        UBAbout.Hide()
+        UEGBAbout.Hide()
     End Sub
     ' Print the document.
 
