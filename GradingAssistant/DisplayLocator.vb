@@ -525,7 +525,6 @@ Public Class DisplayLocator
                 ' ".wrd" file under bint. The second character must also be A to Z for SecondLetter
                 ' to fall in 1 to 26.
                 If Mid(SearchWords(i), 1, 1) >= "A" And Mid(SearchWords(i), 1, 1) <= "Z" And Mid(SearchWords(i), 2, 1) >= "A" And Mid(SearchWords(i), 2, 1) <= "Z" Then
-                    Currentinput = Chr(Asc(Mid(SearchWords(i), 2, 1)) + i - 1)
                     DLWords.FileName = Mid(SearchWords(i), 1, 1)
                     DLWords.FileExt = ".wrd"
                     DLWords.MainDir = gblMainDir + "bint\"
